@@ -65,16 +65,18 @@ Public Class Form1
     End Sub
 
     Private Sub Button103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button103.Click
-        Dim fcenter As New Form2
-        fcenter.ShowDialog()
+        Using fcenter As New Form2
+            fcenter.ShowDialog()
+        End Using
         ' Once the basic data of a new file are saved, the forms read the file as they would an
         ' opened one.
         If NEWF = 999999 And NEW2 = 9999 Then NEWF = 9999
     End Sub
 
     Private Sub Button104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button104.Click
-        Dim fcenter As New Form3
-        fcenter.ShowDialog()
+        Using fcenter As New Form3
+            fcenter.ShowDialog()
+        End Using
     End Sub
 
     ''' <summary>
@@ -82,8 +84,9 @@ Public Class Form1
     ''' </summary>
     Private Sub Button105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button105.Click
         If D(0) = 2.0# Then
-            Dim fcenter As New Form5
-            fcenter.ShowDialog()
+            Using fcenter As New Form5
+                fcenter.ShowDialog()
+            End Using
         Else
             Form4.Instance.ShowDialog()
             Form4.Instance.Dispose()
@@ -91,18 +94,21 @@ Public Class Form1
     End Sub
 
     Private Sub Button106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button106.Click
-        Dim fcenter As New Form6
-        fcenter.ShowDialog()
+        Using fcenter As New Form6
+            fcenter.ShowDialog()
+        End Using
     End Sub
 
     Private Sub Button107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button107.Click
-        Dim fcenter As New Form18
-        fcenter.ShowDialog()
+        Using fcenter As New Form18
+            fcenter.ShowDialog()
+        End Using
     End Sub
 
     Private Sub Button108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button108.Click
-        Dim fcenter As New Form7
-        fcenter.ShowDialog()
+        Using fcenter As New Form7
+            fcenter.ShowDialog()
+        End Using
     End Sub
 
     Private Sub Button111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button111.Click

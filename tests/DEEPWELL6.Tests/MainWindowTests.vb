@@ -17,7 +17,7 @@ Public Class MainWindowTests
                 Assert.Equal("テスト工事", f.TextBox201.Text)
                 f.Close()
             End Sub)
-        main.Close()
+
     End Sub
 
 End Class

@@ -10,11 +10,13 @@ Public Module TestKit
     Public Answers As New Queue(Of DialogResult)
     ''' <summary>The texts of the message boxes answered.</summary>
     Public Shown As New List(Of String)
+    Private main As Form1
 
     ''' <summary>A main window on a new project file.</summary>
     Public Function NewProject() As Form1
-        Dim main As New Form1
-        main.Show()
+        ' One main window for the whole run, never closed, as in the program: the forms it owns
+        ' lay it out again when they are finalized.
+        If main Is Nothing Then main = New Form1 : main.Show()
         main.NewFile(System.IO.Path.GetTempFileName())
         Answers.Clear()
         Shown.Clear()
@@ -27,43 +29,49 @@ Public Module TestKit
     ''' </summary>
     Public Sub Drive(Of T As Form)(ByVal open As Action, ByVal act As Action(Of T))
         Dim done As Boolean = False
-        Dim tm As New Timer With {.Interval = 30}
-        AddHandler tm.Tick,
+        ' Two timers: a timer does not tick again while its own Tick runs, and act runs the
+        ' form's modal message boxes inside the first one's Tick.
+        Dim actor As New Timer With {.Interval = 30}
+        Dim answerer As New Timer With {.Interval = 30}
+        AddHandler actor.Tick,
             Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If f.GetType().Name = "MessageBoxForm" Then
-                        Answer(f)
-                    ElseIf Not done AndAlso TypeOf f Is T AndAlso f.Visible Then
-                        done = True
-                        act(DirectCast(f, T))
-                    End If
+                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                If done OrElse f Is Nothing Then Exit Sub
+                done = True
+                actor.Stop()
+                Try
+                    act(f)
+                Catch
+                    f.Close()
+                    Throw
+                End Try
+            End Sub
+        AddHandler answerer.Tick,
+            Sub()
+                For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                    Answer(box)
                 Next
             End Sub
-        tm.Start()
+        actor.Start()
+        answerer.Start()
         Try
             open()
         Finally
-            tm.Dispose()
+            actor.Dispose()
+            answerer.Dispose()
         End Try
         Assert.True(done, GetType(T).Name & " was not shown")
     End Sub
 
     Private Sub Answer(ByVal box As Form)
         Dim want As DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
-        Shown.Add(AllText(box))
-        For Each b As Button In box.Controls.OfType(Of Button)()
-            If b.DialogResult = want Then b.PerformClick() : Exit Sub
-        Next
-        box.Controls.OfType(Of Button)().First().PerformClick()
+        Shown.Add(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+        Dim buttons = box.Controls.OfType(Of Button)().ToList()
+        Dim hit = buttons.FirstOrDefault(Function(b) b.DialogResult = want)
+        If hit Is Nothing AndAlso want = DialogResult.OK Then hit = buttons.FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes)
+        If hit Is Nothing Then hit = buttons.First()
+        hit.PerformClick()
     End Sub
-
-    Private Function AllText(ByVal c As Control) As String
-        Dim s As String = c.Text
-        For Each x As Control In c.Controls
-            s &= "|" & AllText(x)
-        Next
-        Return s
-    End Function
 
     ''' <summary>Record n of the project file, as a Double.</summary>
     Public Function Rec(ByVal n As Integer) As Double
