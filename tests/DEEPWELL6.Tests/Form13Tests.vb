@@ -1,0 +1,55 @@
+Public Class Form13Tests
+
+    ''' <summary>Writes a record that a form not yet in the build would write (C(32), U(36), D(0)).</summary>
+    Private Sub Put(ByVal n As Integer, ByVal v As Double)
+        Dim fn As Integer = FreeFile()
+        FileOpen(fn, savefile, OpenMode.Random)
+        FilePut(fn, v, n)
+        FileClose(fn)
+    End Sub
+
+    <Fact>
+    Public Sub PumpChosenAndShownAgain()
+        Dim main = NewProject()
+        Drive(Of Form2)(Sub() main.Button103.PerformClick(),
+            Sub(f)
+                f.Radio201.Checked = True
+                f.Button201.PerformClick()
+            End Sub)
+        Put(138, 0.6)
+        Drive(Of Form13)(Sub() Call New Form13().ShowDialog(),
+            Sub(f)
+                Assert.Equal("0.600", f.TextBox1301.Text)
+                Assert.Equal("口径200㎜　４m3/min", f.TextBox1302.Text)
+                f.TextBox1302.Text = "口径150㎜　水中ポンプ　２m3/min"
+                f.TextBox1303.Text = "2.5"
+                f.Button1301.PerformClick()
+            End Sub)
+        Assert.Equal(2.5, Rec(706))
+        Assert.Equal(1.0#, Rec(3))
+        PONP = ""
+        main.OpenFile(savefile)
+        Drive(Of Form13)(Sub() Call New Form13().ShowDialog(),
+            Sub(f)
+                Assert.Equal("口径150㎜　水中ポンプ　２m3/min", f.TextBox1302.Text)
+                Assert.Equal("2.500", f.TextBox1303.Text)
+                f.Close()
+            End Sub)
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UnsteadyShowsU36()
+        Dim main = NewProject()
+        Put(3, 2.0#)
+        Put(138, 0.6)
+        Put(270, 0.8)
+        Drive(Of Form13)(Sub() Call New Form13().ShowDialog(),
+            Sub(f)
+                Assert.Equal("0.800", f.TextBox1301.Text)
+                f.Close()
+            End Sub)
+        main.Close()
+    End Sub
+
+End Class
