@@ -8,7 +8,7 @@ Public Class Form21Tests
         FileClose(fn)
     End Sub
 
-    Private Sub Fill(ByVal f As Form21, ByVal ParamArray boxes() As Object)
+    Private Sub Fill(ByVal ParamArray boxes() As Object)
         For n = 0 To boxes.Length - 1 Step 2
             DirectCast(boxes(n), TextBox).Text = boxes(n + 1)
         Next n
@@ -29,7 +29,7 @@ Public Class Form21Tests
             Sub(f)
                 Assert.Equal("0.60000", f.TextBox2111.Text)
                 Assert.Equal("2.500", f.TextBox2109.Text)
-                Fill(f, f.TextBox2101, "30", f.TextBox2102, "0.1", f.TextBox2103, "5", f.TextBox2104, "2",
+                Fill(f.TextBox2101, "30", f.TextBox2102, "0.1", f.TextBox2103, "5", f.TextBox2104, "2",
                      f.TextBox2105, "1", f.TextBox2106, "1", f.TextBox2107, "1", f.TextBox2108, "100",
                      f.TextBox2110, "30", f.TextBox2112, "15", f.TextBox2113, "5", f.TextBox2114, "0.3",
                      f.TextBox2115, "20", f.TextBox2116, "30", f.TextBox2117, "0.1", f.TextBox2118, "20",
@@ -118,10 +118,10 @@ Public Class Form21Tests
             Sub(f)
                 f.CheckBox2101.Checked = False
                 f.CheckBox2105.Checked = False
-                Fill(f, f.TextBox2102, "0.1", f.TextBox2118, "20", f.TextBox2119, "2", f.TextBox2113, "5",
+                Fill(f.TextBox2102, "0.1", f.TextBox2118, "20", f.TextBox2119, "2", f.TextBox2113, "5",
                      f.TextBox2114, "0.3", f.TextBox2115, "20", f.TextBox2116, "30", f.TextBox2125, "0.02")
                 For Each r As String() In {New String() {"22", "0.339", "ＯＫ", "ＯＫ"}, New String() {"21.999", "0.34", "ＮＧ", "ＮＧ"}}
-                    Fill(f, f.TextBox2110, r(0), f.TextBox2111, r(1))
+                    Fill(f.TextBox2110, r(0), f.TextBox2111, r(1))
                     f.Button2103.PerformClick()
                     Assert.Equal("22.000", f.TextBox2142.Text)
                     Assert.Equal(r(2), f.TextBox2143.Text)
