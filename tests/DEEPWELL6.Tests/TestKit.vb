@@ -29,6 +29,7 @@ Public Module TestKit
     ''' </summary>
     Public Sub Drive(Of T As Form)(ByVal open As Action, ByVal act As Action(Of T))
         Dim done As Boolean = False
+        Dim failure As Exception = Nothing
         ' Two timers: a timer does not tick again while its own Tick runs, and act runs the
         ' form's modal message boxes inside the first one's Tick.
         Dim actor As New Timer With {.Interval = 30}
@@ -41,9 +42,9 @@ Public Module TestKit
                 actor.Stop()
                 Try
                     act(f)
-                Catch
+                Catch ex As Exception
+                    failure = ex
                     f.Close()
-                    Throw
                 End Try
             End Sub
         AddHandler answerer.Tick,
@@ -60,6 +61,7 @@ Public Module TestKit
             actor.Dispose()
             answerer.Dispose()
         End Try
+        If failure IsNot Nothing Then Throw failure
         Assert.True(done, GetType(T).Name & " was not shown")
     End Sub
 
@@ -67,8 +69,9 @@ Public Module TestKit
         Dim want As DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
         Shown.Add(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
         Dim buttons = box.Controls.OfType(Of Button)().ToList()
-        Dim hit = buttons.FirstOrDefault(Function(b) b.DialogResult = want)
-        If hit Is Nothing AndAlso want = DialogResult.OK Then hit = buttons.FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes)
+        ' Mono's Yes/No buttons carry no such DialogResult: they are found by their text.
+        Dim hit = buttons.FirstOrDefault(Function(b) b.Text = want.ToString())
+        If hit Is Nothing AndAlso want = DialogResult.OK Then hit = buttons.FirstOrDefault(Function(b) b.Text = "Yes")
         If hit Is Nothing Then hit = buttons.First()
         hit.PerformClick()
     End Sub
