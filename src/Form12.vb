@@ -68,14 +68,14 @@ Partial Public Class Form12
         FileGet(filenum, D(16), 93)
 
 
-        ' C(12) to C(32) come from records 118 to 138. C(33) is read separately from record 199.
+        ' C(12) to C(32) come from records 118 to 138. C(34) is read separately from record 199.
         For I = 12 To 32
             J = I + 106
             FileGet(filenum, C(I), J)
         Next I
 
 
-        FileGet(filenum, C(33), 199)
+        FileGet(filenum, C(34), 199)
 
 
         ' F is read row by row. F(I, I1) is record 200 + 4*I + I1, so F(11, 3) is record 247 and
@@ -94,7 +94,7 @@ Partial Public Class Form12
         Next I
 
 
-        FileGet(filenum, U(37), 331)
+        FileGet(filenum, U(38), 331)
 
 
         ' H uses the same row-major layout starting at 332. It ends at 379, just before T(14) at
@@ -141,8 +141,6 @@ Partial Public Class Form12
 
         If D(0) = 1 Or D(0) = 3 Then
 
-            ' C(34) is not read from the file in this method, so this shows whatever value it
-            ' already holds when the form loads.
             TextBox1201.Text = Format(C(34), "###,##0.000")
 
             ' Each row fills four boxes. The first is the step number rounded to an integer. The
@@ -216,7 +214,6 @@ Partial Public Class Form12
         If D(0) = 2 Or D(0) = 3 Then
 
 
-            ' U(38) is likewise not read from the file above.
             TextBox1250.Text = Format(U(38), "###,##0.000")
 
             ' Row i of H uses TextBox1251 + 4i through 1254 + 4i.
