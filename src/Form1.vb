@@ -11,7 +11,7 @@ Public Class Form1
     ''' The input commands stay disabled until a project file is chosen.
     ''' </summary>
     Private Sub Buttons()
-        For Each B As Button In New Button() {Button103, Button104, Button105, Button106, Button107, Button108}
+        For Each B As Button In New Button() {Button103, Button104, Button105, Button106, Button107, Button108, Button109}
             B.Enabled = (savefile <> "")
         Next
         If savefile <> "" Then Label101.Text = savefile
@@ -103,6 +103,11 @@ Public Class Form1
     Private Sub Button108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button108.Click
         Dim fcenter As New Form7
         fcenter.ShowDialog()
+    End Sub
+
+    Private Sub Button109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button109.Click
+        Dim fcenter As New Form8
+        fcenter.Show()
     End Sub
 
     Private Sub Button111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button111.Click
