@@ -22,6 +22,7 @@ Partial Class Form1
     Friend WithEvents Button106 As System.Windows.Forms.Button
     Friend WithEvents Button107 As System.Windows.Forms.Button
     Friend WithEvents Button108 As System.Windows.Forms.Button
+    Friend WithEvents Button110 As System.Windows.Forms.Button
     Friend WithEvents Button111 As System.Windows.Forms.Button
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
@@ -36,6 +37,7 @@ Partial Class Form1
         Me.Button106 = New System.Windows.Forms.Button
         Me.Button107 = New System.Windows.Forms.Button
         Me.Button108 = New System.Windows.Forms.Button
+        Me.Button110 = New System.Windows.Forms.Button
         Me.Button111 = New System.Windows.Forms.Button
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog
@@ -61,15 +63,17 @@ Partial Class Form1
         Me.Button107.Text = "5.計画地下水位の計画位置"
         Me.Button108.Location = New System.Drawing.Point(24, 304)
         Me.Button108.Text = "6.水位低下確認位置"
+        Me.Button110.Location = New System.Drawing.Point(24, 384)
+        Me.Button110.Text = "印刷"
         Me.Button111.Location = New System.Drawing.Point(24, 424)
         Me.Button111.Text = "終了"
-        For Each B As System.Windows.Forms.Button In New System.Windows.Forms.Button() {Button103, Button104, Button105, Button106, Button107, Button108, Button111}
+        For Each B As System.Windows.Forms.Button In New System.Windows.Forms.Button() {Button103, Button104, Button105, Button106, Button107, Button108, Button110, Button111}
             B.Size = New System.Drawing.Size(352, 32)
         Next
         Me.SaveFileDialog1.OverwritePrompt = True
         Me.AutoScaleBaseSize = New System.Drawing.Size(7, 13)
         Me.ClientSize = New System.Drawing.Size(400, 472)
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Label101, Button101, Button102, Button103, Button104, Button105, Button106, Button107, Button108, Button111})
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Label101, Button101, Button102, Button103, Button104, Button105, Button106, Button107, Button108, Button110, Button111})
         Me.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False

@@ -11,7 +11,7 @@ Public Class Form1
     ''' The input commands stay disabled until a project file is chosen.
     ''' </summary>
     Private Sub Buttons()
-        For Each B As Button In New Button() {Button103, Button104, Button105, Button106, Button107, Button108}
+        For Each B As Button In New Button() {Button103, Button104, Button105, Button106, Button107, Button108, Button110}
             B.Enabled = (savefile <> "")
         Next
         If savefile <> "" Then Label101.Text = savefile
@@ -103,6 +103,16 @@ Public Class Form1
     Private Sub Button108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button108.Click
         Dim fcenter As New Form7
         fcenter.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' 印刷: only on a file with data.
+    ''' </summary>
+    Private Sub Button110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button110.Click
+        If NEWF <> 999 And savefile <> "" Then
+            Dim fcenter As New GOPRI
+            fcenter.ShowDialog()
+        End If
     End Sub
 
     Private Sub Button111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button111.Click

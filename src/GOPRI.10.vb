@@ -5,7 +5,7 @@ Partial Public Class GOPRI
     ''' Prints one fixed page: section (2) on the influence radius, then section (3) on the total
     ''' pumping rate. HasMorePages is never set here, so the print job ends after this page.
     ''' </summary>
-    Private Sub PrintDocument7_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument7_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument7.PrintPage
         ' PNO is advanced before the header and footer helpers run, so any of them that reads PNO
         ' sees this page's number.
         PNO = PNO + 1

@@ -10,7 +10,7 @@ Partial Public Class GOPRI
     ''' Prints the "possible pumping rate per well" page. D(0) = 1 selects the Sichardt formula; any
     ''' other value selects the Theis formula.
     ''' </summary>
-    Private Sub PrintDocument8_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument8_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument8.PrintPage
         ' PNO is incremented before the header and footer are drawn, so they show this page's
         ' number.
         PNO = PNO + 1
@@ -90,14 +90,11 @@ Partial Public Class GOPRI
                 ' W(u). For u = 0.01 it gives ln(56.25) ≈ 4.0298. For u ≥ 0.5625 the result is
                 ' zero or negative.
                 Q11 = Math.Log(2.25 / (4 * U1))
-                ' PR(750) is overwritten on every print of this page. PTEXT(10) reads it on the
-                ' next lines, so the assignment must come first.
-                PR(750) = VB.Format(Q11, "###,###,##0.000000")
                 .DrawString("       ディープウエル１本当りの揚水できる揚水量は、タイスの式により求める。", FONTAP, Brushes.Black, 116, 132)
                 X5 = 188 : Y5 = 80
                 PTEXT(9) = PR(399) & " × " & PR(54)
                 ' 0.0796 ≈ 1/(4π), so the printed form T·sw / (0.0796·W(u)) equals 4πT·sw / W(u).
-                PTEXT(10) = "0.0796 × " & PR(750)
+                PTEXT(10) = "0.0796 × " & VB.Format(Q11, "###,###,##0.000000")
                 PTEXT(11) = VB.Format(U(17), "＝  ###,###,##0.000 m /min")
                 LINE1 = .MeasureString(PTEXT(9), FONTAP).Width
                 LINE2 = .MeasureString(PTEXT(11), FONTAP).Width

@@ -8,7 +8,7 @@ Imports System.Windows.Forms
 Partial Public Class GOPRI
 	Inherits System.Windows.Forms.Form
 
-    Private Sub PrintDocument9_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument9_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument9.PrintPage
         ' PNO is advanced before PageNomber draws it, so the number shown is this page's.
         PNO = PNO + 1
         PrintArea(e.Graphics)
@@ -169,7 +169,7 @@ Line215:
 
         End With
     End Sub
-    Private Sub PrintDocument10_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument10_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument10.PrintPage
         PNO = PNO + 1
         PrintArea(e.Graphics)
         Call DateTime(e.Graphics)

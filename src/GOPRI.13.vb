@@ -7,7 +7,7 @@ Partial Public Class GOPRI
     ''' planned level is taken, and C(0) picks the aquifer form. e.HasMorePages is never set, so it
     ''' keeps its default of False and the print job ends after this page.
     ''' </summary>
-    Private Sub PrintDocument11_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument11_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument11.PrintPage
 
         '----------------------------------------
         '印刷処理（「PrintDocument11_PrintPage」イベントハンドラ）

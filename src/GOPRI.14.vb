@@ -8,7 +8,7 @@ Partial Public Class GOPRI
 	''' total rate (D(0) = 1) or the W(u) form. HasMorePages is never set, so the print job ends
 	''' after this page.
 	''' </summary>
-	Private Sub PrintDocument12_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+	Private Sub PrintDocument12_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument12.PrintPage
 
         ' Incremented before the header and footer helpers run, so they see this page's number.
         PNO = PNO + 1

@@ -6,7 +6,7 @@ Partial Public Class GOPRI
     ''' coordinates, in-well level Hx and drawdown Sx. D(0) selects the formula set, and
     ''' PrintDocument21 carries any rows past 18.
     ''' </summary>
-    Private Sub PrintDocument13_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument13_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument13.PrintPage
         ' PNO is raised before PageNomber runs, so the number printed is this page's own.
         PNO = PNO + 1
         Call PrintArea(e.Graphics)                                          'エリア描画
@@ -235,7 +235,7 @@ Partial Public Class GOPRI
     ''' Prints the cumulative-distance table. Unlike section 6 it has no 18-row cap, so all D(13)
     ''' wells must fit on this one page.
     ''' </summary>
-    Private Sub PrintDocument14_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument14_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument14.PrintPage
         PNO = PNO + 1
         Call PrintArea(e.Graphics)                                          'エリア描画
         Call DateTime(e.Graphics)                                           '日付印字

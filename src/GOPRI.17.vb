@@ -11,7 +11,7 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class GOPRI
     Inherits System.Windows.Forms.Form
 
-    Private Sub PrintDocument15_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument15_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument15.PrintPage
         ' PNO is raised before PageNomber runs, so the number printed is this page's own number.
         PNO = PNO + 1
         PrintArea(e.Graphics)                                    '// 印刷枠

@@ -236,7 +236,7 @@ Partial Public Class GOPRI
         Call PageSet()
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
     End Sub
 End Class

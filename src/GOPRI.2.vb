@@ -2,7 +2,7 @@ Option Explicit On
 Partial Public Class GOPRI
     Inherits System.Windows.Forms.Form
 
-    Private Sub GOPRI_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GOPRI_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim PATH As String
 
@@ -12,7 +12,7 @@ Partial Public Class GOPRI
 
         PATH = System.IO.Directory.GetCurrentDirectory()
         ' This uses the process working directory, not the folder of the executable.
-        GRAPPATH1 = PATH & "\Fig22.jpg"
+        GRAPPATH1 = System.IO.Path.Combine(PATH, "Fig22.jpg")
 
         filenum = FreeFile()
         ' In Random mode every FileGet names its record number. The slot numbers below are
@@ -365,7 +365,7 @@ Partial Public Class GOPRI
         PR(193) = Format(SE(53), "##,##0.00000")          '初期設定
         PR(194) = Format(SE(54), "###0")          '初期設定
 
-        PR(199) = Format(C(25), "##,##0.00000")          '初期設定
+        PR(199) = Format(C(34), "##,##0.00000")          '初期設定
         '＊
         PR(258) = Format(U(24), "##0")          '初期設定 D11
         PR(263) = Format(U(29), "###,###,###0.000")          '初期設定
@@ -554,10 +554,10 @@ Partial Public Class GOPRI
 
         ElseIf JRP = 5 Then
 
-            ListBox1.Items.Add(" 6:　4.計画水位低下位置")
-            ListBox1.Items.Add(" 7:　5.水位低下確認位置")
-            ListBox1.Items.Add(" 8:§2.定常状態の計算")
-            ListBox1.Items.Add(" 8: 1.地下掘削部全体の必要揚水量")
+            ListBox1.Items.Add(" 5:　4.計画水位低下位置")
+            ListBox1.Items.Add(" 6:　5.水位低下確認位置")
+            ListBox1.Items.Add(" 7:§2.定常状態の計算")
+            ListBox1.Items.Add(" 7: 1.地下掘削部全体の必要揚水量")
             ListBox1.Items.Add("10: 2.ディープウエル1本当りの可能揚水量")
             ListBox1.Items.Add("11: 3.ディープウエルの必要本数")
             ListBox1.Items.Add("12: 4.単一井戸とみなした場合の水位低下分布")
@@ -592,6 +592,7 @@ Partial Public Class GOPRI
 
         End If
 
+        PageSet()
     End Sub
 
 End Class

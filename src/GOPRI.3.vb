@@ -103,20 +103,20 @@ Partial Public Class GOPRI
     Private Sub ComboBoxC_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxC.Enter
         ComboBoxC.DroppedDown = True
     End Sub
-    Private Sub ComboBox6_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox6_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox6.Enter
         ComboBox6.DroppedDown = True
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Close()
     End Sub
-    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
         PageSet()
         ' PageSet alone does not change the preview; InvalidatePreview makes the control render
         ' the pages again with the new values.
         PrintPreviewControl1.InvalidatePreview()
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Try
             PageSetupDialog1.PageSettings = PPrintSetting '現在の用紙の設定をダイアログ表示前に反映する
             ' The dialog result is not checked, so the steps below also run after Cancel.
@@ -137,7 +137,7 @@ Partial Public Class GOPRI
         End Try
     End Sub
 
-    Private Sub GOPRI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GOPRI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Click
         Try
             PrintDocument1.DefaultPageSettings = PPrintSetting
             PrintDocument23.DefaultPageSettings = PPrintSetting
@@ -262,7 +262,7 @@ Partial Public Class GOPRI
         End Try
     End Sub
 
-    Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox6.SelectedIndexChanged
         Select Case ComboBox6.Text
             ' "自動" lets the control fit the page to its own size.
             Case "自動"
@@ -296,7 +296,7 @@ Partial Public Class GOPRI
         End Select
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
             ' ShowEffects adds underline, strikeout and colour to the dialog; the chosen font is
             ' not read back in this method.

@@ -5,7 +5,12 @@ Partial Public Class GOPRI
 #Region " Windows フォーム デザイナで生成されたコード "
 
     '****** 印刷 *****
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Under Mono the preview leaves its own controller on each document it has shown, so
+        ' Print would go to the preview instead of the printer.
+        For Each P As System.Drawing.Printing.PrintDocument In PageDocuments()
+            P.PrintController = New System.Drawing.Printing.StandardPrintController
+        Next
         ' Only this first Print sits inside the Try. If it throws, the message is shown and no
         ' other page is attempted.
         Try
@@ -425,6 +430,88 @@ Partial Public Class GOPRI
                 End If
             End If
         End If
+    End Sub
+
+    '****** プレビューページの印刷 *****
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If JRP = 0 Or NumericUpDown1.Value < 1 Or NumericUpDown1.Value > PageDocuments().Count Then Exit Sub
+        PageSet()
+        Try
+            PrintPreviewControl1.Document.PrintController = New System.Drawing.Printing.StandardPrintController
+            PrintPreviewControl1.Document.Print()
+        Catch
+            MsgBox("ErrorNo=999" & vbCrLf & "プリンターの電源が入っていないか接続されていません", MsgBoxStyle.Exclamation)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The pages of the report in the order Button1_Click prints them for the layout JRP.
+    ''' </summary>
+    Private Function PageDocuments() As List(Of System.Drawing.Printing.PrintDocument)
+        Dim P As New List(Of System.Drawing.Printing.PrintDocument)
+        P.AddRange({PrintDocument1, PrintDocument23, PrintDocument2, PrintDocument3})
+        If JRP = 3 Or JRP = 6 Then P.Add(PrintDocument4)
+        P.AddRange({PrintDocument25, PrintDocument5, PrintDocument6, PrintDocument7})
+        If JRP >= 4 Then P.Add(PrintDocument24)
+        P.AddRange({PrintDocument8, PrintDocument19, PrintDocument9, PrintDocument10, PrintDocument11, PrintDocument12})
+        If JRP = 3 Or JRP = 6 Then P.Add(PrintDocument20)
+        P.Add(PrintDocument13)
+        If JRP = 3 Or JRP = 6 Then P.Add(PrintDocument21)
+        P.AddRange({PrintDocument14, PrintDocument15})
+        If JRP <> 1 And JRP <> 4 Then P.Add(PrintDocument22)
+        P.AddRange({PrintDocument16, PrintDocument17, PrintDocument18})
+        If SE(0) = 1 Then
+            P.AddRange({PrintDocument26, PrintDocument32, PrintDocument27})
+            If SE(6) + SE(7) <> 0 Then P.Add(PrintDocument28)
+            P.AddRange({PrintDocument29, PrintDocument33, PrintDocument30, PrintDocument34, PrintDocument31})
+        End If
+        Return P
+    End Function
+
+    ''' <summary>
+    ''' Sets up what every page draws with (page settings, string formats, fonts, the frame from
+    ''' the margins) and shows page NumericUpDown1 of the report. Page 0 or a page past the end
+    ''' leaves the preview on its page.
+    ''' </summary>
+    Private Sub PageSet()
+        Dim P As List(Of System.Drawing.Printing.PrintDocument) = PageDocuments()
+        Dim N, PW, PH As Integer
+        If PPrintSetting Is Nothing Then PPrintSetting = PrintDocument1.DefaultPageSettings
+        If stringFormat01 Is Nothing Then
+            stringFormat01 = New StringFormat
+            stringFormat02 = New StringFormat
+            stringFormat03 = New StringFormat
+        End If
+        stringFormat01.Alignment = StringAlignment.Center
+        stringFormat02.Alignment = StringAlignment.Far
+        stringFormat03.Alignment = StringAlignment.Near
+        FONTST = FontDialog1.Font
+        FONTA = FontDialogA.Font
+        FONTB = FontDialogB.Font
+        FONTC = FontDialogC.Font
+        FONTAP = New Font("MS UI Gothic", 11, FontStyle.Regular)
+        FONTSP = New Font("MS UI Gothic", 14, FontStyle.Regular)
+        FONTMP = New Font("MS UI Gothic", 9, FontStyle.Regular)
+        ' The frame as PrintDocument1_PrintPage takes it from the margin bounds.
+        With PPrintSetting
+            PW = .PaperSize.Width
+            PH = .PaperSize.Height
+            If .Landscape Then PW = .PaperSize.Height : PH = .PaperSize.Width
+            XXTOP = .Margins.Left - 20
+            YYTOP = .Margins.Top - 20
+            XXWIDTH = PW - .Margins.Left - .Margins.Right + 40
+            YYHEIGHT = PH - .Margins.Top - .Margins.Bottom + 40
+            PAPERSIZEWIDTH = .PaperSize.Width
+            PAPERSIZEHEIGHT = .PaperSize.Height
+            XXBOTTOM = .PaperSize.Width - PW + .Margins.Right
+            YYBOTTOM = .PaperSize.Height - PH + .Margins.Bottom
+        End With
+        N = NumericUpDown1.Value
+        If JRP >= 1 And N >= 1 And N <= P.Count Then
+            BPNON = N
+            PrintPreviewControl1.Document = P(N - 1)
+        End If
+        PrintPreviewControl1.InvalidatePreview()
     End Sub
 
     '*************** 作図 ***************

@@ -6,9 +6,17 @@ Partial Public Class GOPRI
     Private PAPERSIZEHEIGHT As Integer
     Private FONTMP As Font
     Private FONTSP As Font
+    Private JRP, JR, WAKUSEN, PNO, SNO, J2, J6, J7, N1, N2, N3, N4, N5, N7, N8, N9, WELLR As Integer
+    Private X5, Y5, X3, Y3, J3, J4, J5, N6, PLANX, PLANY, PLANX1, PLANY1, PLANSIZEX, PLANSIZEY, XSSCALE, YSSCALE As Single
+    Private LINE1, LINE2, LINE3, LINE4, LINE5, LINE6, LINE7, LINE8, LINE9, LINE10, LINE11 As Single
+    Private VIEWX(13), VIEWY(10), LINEX(5), LINEY(5) As Single
+    Private SVIEW(6), PLANXMIN, PLANYMIN, DWPXMIN, DWPYMIN, LMAX, QT1, QT2, ST1, ST2, MU, ML, K1, PP As Double
+    Private PTEXT(44) As String
+    Private DAT1, DAT2, DAT3, SF1, SF2, SF3, SF4, SF5, SF6, SF7, SF8, Sf9, SF10, SF11 As String
+    Private BSE1, BSE2, BSE3, BSE4, BSE5, BSE6, BSE9, GRAPPATH, GRAPPATH1 As String
 #End Region
 
-    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
 
         ' Page numbering restarts at 1 on every print run, and PrintDocument2_PrintPage increments
@@ -216,7 +224,7 @@ Partial Public Class GOPRI
         End With
     End Sub
 
-    Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
         ' This continues numbering from PNO = 1, which is set by PrintDocument1_PrintPage. It also
         ' reuses FONTAP from that handler.
         PNO += 1
