@@ -116,8 +116,9 @@ Public Class Form1
     ''' </summary>
     Private Sub Button110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button110.Click
         If NEWF <> 999 And savefile <> "" Then
-            Dim fcenter As New GOPRI
-            fcenter.ShowDialog()
+            Using fcenter As New GOPRI
+                fcenter.ShowDialog()
+            End Using
         End If
     End Sub
 

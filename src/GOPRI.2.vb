@@ -592,7 +592,6 @@ Partial Public Class GOPRI
 
         End If
 
-        PageSet()
     End Sub
 
 End Class

@@ -434,7 +434,6 @@ Partial Public Class GOPRI
 
     '****** プレビューページの印刷 *****
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        If JRP = 0 Or NumericUpDown1.Value < 1 Or NumericUpDown1.Value > PageDocuments().Count Then Exit Sub
         PageSet()
         Try
             PrintPreviewControl1.Document.PrintController = New System.Drawing.Printing.StandardPrintController
@@ -507,7 +506,7 @@ Partial Public Class GOPRI
             YYBOTTOM = .PaperSize.Height - PH + .Margins.Bottom
         End With
         N = NumericUpDown1.Value
-        If JRP >= 1 And N >= 1 And N <= P.Count Then
+        If N >= 1 And N <= P.Count Then
             BPNON = N
             PrintPreviewControl1.Document = P(N - 1)
         End If
