@@ -251,4 +251,9 @@ Public Class Form10
         End If
     End Sub
 
+    Private Sub Button1001_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1001.Click
+        Dim form As New Form8
+        form.Show()
+    End Sub
+
 End Class

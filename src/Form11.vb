@@ -200,4 +200,9 @@ Public Class Form11
         End If
     End Sub
 
+    Private Sub Button1101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1101.Click
+        Dim form As New Form8
+        form.Show()
+    End Sub
+
 End Class

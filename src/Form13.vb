@@ -35,6 +35,8 @@ Public Class Form13
         FilePut(filenum, D(17), 706)
         FileClose(filenum)
         Me.Close()
+        Dim form As New Form8
+        form.Show()
 
     End Sub
 

@@ -195,6 +195,8 @@ Public Class Form21
         Next I
         FileClose(filenum)
         Me.Close()
+        Dim form As New Form8
+        form.Show()
 
     End Sub
 

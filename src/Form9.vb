@@ -164,6 +164,8 @@ Public Class Form9
         End If
         FileClose(filenum)
         Me.Close()
+        Dim form As New Form8
+        form.Show()
     End Sub
 
     Private Sub Button903_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button903.Click

@@ -4,17 +4,16 @@ Public Class Form12Tests
     Public Sub MenuOpensItsForms()
         Dim main = Projects.Steady(True)
         frm10 = False
-        Opens(Of Form9)(main, "Button801", Sub(f) f.Close())
-        Opens(Of Form10)(main, "Button802", Sub(f) f.Close())
+        ' The OK of each calculation form opens the menu again.
+        Opens(Of Form9)(main, "Button801", Sub(f) f.Button902.PerformClick())
+        Opens(Of Form10)(main, "Button802", Sub(f) f.Button1001.PerformClick())
         Assert.True(frm10)
-        Opens(Of Form11)(main, "Button803", Sub(f) f.Close())
+        Opens(Of Form11)(main, "Button803", Sub(f) f.Button1101.PerformClick())
         Opens(Of Form13)(main, "Button805", Sub(f) f.Close())
         Opens(Of Form21)(main, "Button1", Sub(f) f.Close())
-        ' Form12's OK opens the menu again.
         Opens(Of Form12)(main, "Button804", Sub(f) f.Button1201.PerformClick())
         Application.OpenForms.OfType(Of Form8)().Single().Button806.PerformClick()
         Assert.Empty(Application.OpenForms.OfType(Of Form8)())
-        main.Close()
     End Sub
 
     ''' <summary>
@@ -58,12 +57,11 @@ Public Class Form12Tests
                     Shows(f, box, want)
                     f.Close()
                 End Sub)
-            main.Close()
         Next
     End Sub
 
     Private Sub Opens(Of T As Form)(ByVal main As Form1, ByVal button As String, ByVal act As Action(Of T))
-        main.Button109.PerformClick()
+        If Not Application.OpenForms.OfType(Of Form8)().Any() Then main.Button109.PerformClick()
         Dim menu = Application.OpenForms.OfType(Of Form8)().Single()
         Drive(Of T)(Sub() CType(menu.Controls(button), Button).PerformClick(), act)
         Assert.True(menu.IsDisposed)

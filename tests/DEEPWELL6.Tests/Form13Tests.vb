@@ -35,7 +35,6 @@ Public Class Form13Tests
                 Assert.Equal("2.500", f.TextBox1303.Text)
                 f.Close()
             End Sub)
-        main.Close()
     End Sub
 
     <Fact>
@@ -49,7 +48,6 @@ Public Class Form13Tests
                 Assert.Equal("0.800", f.TextBox1301.Text)
                 f.Close()
             End Sub)
-        main.Close()
     End Sub
 
 End Class

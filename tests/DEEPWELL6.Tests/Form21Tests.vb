@@ -82,7 +82,6 @@ Public Class Form21Tests
                 Assert.Equal("10.000", f.TextBox2144.Text)
                 f.Close()
             End Sub)
-        main.Close()
     End Sub
 
     ''' <summary>
@@ -104,7 +103,6 @@ Public Class Form21Tests
                 Next
                 f.Close()
             End Sub)
-        main.Close()
     End Sub
 
     ''' <summary>
@@ -131,7 +129,6 @@ Public Class Form21Tests
                 Next
                 f.Close()
             End Sub)
-        main.Close()
     End Sub
 
 End Class

@@ -32,7 +32,6 @@ Public Class Form9Tests
                 Assert.Equal(Format(8 * q, "###,##0.000"), f.TextBox907.Text)
                 f.Button903.PerformClick()
             End Sub)
-        main.Close()
     End Sub
 
     ''' <summary>
@@ -52,7 +51,6 @@ Public Class Form9Tests
         Assert.Equal(R2, Rec(1242), 9)
         Assert.Equal(Math.PI * 0.02 * (23 ^ 2 - 21 ^ 2) / (Math.Log(R1) - LnX()), Rec(1251), 9)
         Assert.Equal(Math.PI * 0.01 * (21 ^ 2 - 18 ^ 2) / (Math.Log(R2) - LnX()), Rec(1252), 9)
-        main.Close()
     End Sub
 
     <Fact>
@@ -76,7 +74,6 @@ Public Class Form9Tests
         Assert.Equal(1.2 * Qo / q, Rec(252), 9)
         Assert.Equal(8.0#, Rec(258))
         Assert.Equal(8 * q, Rec(264), 9)
-        main.Close()
     End Sub
 
     ''' <summary>R = 300 m typed in Form6: used as it is, and u and W(u) of Form5 are kept.</summary>
@@ -86,14 +83,12 @@ Public Class Form9Tests
         Run()
         Assert.Equal(300.0#, Rec(119))
         Assert.Equal(2 * Math.PI * 0.01 * 20 * 5 / (Math.Log(300) - LnX()), Rec(120), 9)
-        main.Close()
         main = Projects.Unsteady(typedR:=True)
         Dim u = Rec(62), Wu = Rec(63)
         Run()
         Assert.Equal(300.0#, Rec(61))
         Assert.Equal(u, Rec(62))
         Assert.Equal(Wu, Rec(63))
-        main.Close()
     End Sub
 
     ''' <summary>計算処理 and OK.</summary>

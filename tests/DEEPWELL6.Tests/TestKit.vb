@@ -17,6 +17,9 @@ Public Module TestKit
         ' One main window for the whole run, never closed, as in the program: the forms it owns
         ' lay it out again when they are finalized.
         If main Is Nothing Then main = New Form1 : main.Show()
+        For Each other As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot main).ToList()
+            other.Close()
+        Next
         main.NewFile(System.IO.Path.GetTempFileName())
         Answers.Clear()
         Shown.Clear()
