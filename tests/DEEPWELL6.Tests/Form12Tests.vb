@@ -4,14 +4,19 @@ Public Class Form12Tests
     Public Sub MenuOpensItsForms()
         Dim main = Projects.Steady(True)
         frm10 = False
-        ' The OK of each calculation form opens the menu again.
-        Opens(Of Form9)(main, "Button801", Sub(f) f.Button902.PerformClick())
-        Opens(Of Form10)(main, "Button802", Sub(f) f.Button1001.PerformClick())
+        ' The whole chain from the menu: each form computes, its OK saves and opens the menu again.
+        Opens(Of Form9)(main, "Button801", Sub(f) Press(f, "Button901", "Button902"))
+        Opens(Of Form10)(main, "Button802", Sub(f) Press(f, "Button1003", "Button1001"))
         Assert.True(frm10)
-        Opens(Of Form11)(main, "Button803", Sub(f) f.Button1101.PerformClick())
+        Opens(Of Form11)(main, "Button803", Sub(f) Press(f, "Button1103", "Button1101"))
         Opens(Of Form13)(main, "Button805", Sub(f) f.Close())
         Opens(Of Form21)(main, "Button1", Sub(f) f.Close())
-        Opens(Of Form12)(main, "Button804", Sub(f) f.Button1201.PerformClick())
+        Opens(Of Form12)(main, "Button804", Sub(f) Press(f, "Button1203", "Button1201"))
+        ' nd (Form9), R (Form10), Sx at well 1 (Form11), the drawdown at check point 1 (Form12).
+        Assert.Equal(8.0#, Rec(128))
+        Assert.All({Rec(134), Rec(803), Rec(203)}, Sub(v) Assert.True(v > 0))
+        ' The menu came from the main window only at the start and after the two forms closed by hand.
+        Assert.Equal(3, fromMain)
         Application.OpenForms.OfType(Of Form8)().Single().Button806.PerformClick()
         Assert.Empty(Application.OpenForms.OfType(Of Form8)())
     End Sub
@@ -60,8 +65,16 @@ Public Class Form12Tests
         Next
     End Sub
 
+    Private fromMain As Integer
+
+    Private Sub Press(ByVal f As Form, ByVal ParamArray buttons() As String)
+        For Each b In buttons
+            CType(f.Controls.Find(b, True)(0), Button).PerformClick()
+        Next
+    End Sub
+
     Private Sub Opens(Of T As Form)(ByVal main As Form1, ByVal button As String, ByVal act As Action(Of T))
-        If Not Application.OpenForms.OfType(Of Form8)().Any() Then main.Button109.PerformClick()
+        If Not Application.OpenForms.OfType(Of Form8)().Any() Then main.Button109.PerformClick() : fromMain += 1
         Dim menu = Application.OpenForms.OfType(Of Form8)().Single()
         Drive(Of T)(Sub() CType(menu.Controls(button), Button).PerformClick(), act)
         Assert.True(menu.IsDisposed)
