@@ -53,6 +53,24 @@ Public Class GopriTests
     End Sub
 
     <Fact>
+    Public Sub CompanyNameIsSavedAndShownAgain()
+        Dim main = Projects.Steady(True)
+        Drive(Of GOPRI)(Sub() main.Button110.PerformClick(),
+            Sub(f)
+                f.CheckBoxC.Checked = True
+                f.TextBoxC.Text = "株式会社テスト"
+                f.ButtonC.PerformClick()
+                f.Close()
+            End Sub)
+        ComName = ""
+        Drive(Of GOPRI)(Sub() main.Button110.PerformClick(),
+            Sub(f)
+                Assert.Equal("株式会社テスト", f.TextBoxC.Text)
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PrintsWholeReport()
         Dim main = Projects.Steady(False)
         Dim before = Pdfs()
