@@ -42,7 +42,8 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' ファイルを開く: the forms read the file, and Form18 uses the wells of Form6 from memory.
+    ''' ファイルを開く: the forms read the file; Form6, Form12 and Form18 draw the outline, the wells
+    ''' and the check points from memory.
     ''' </summary>
     Public Sub OpenFile(ByVal path As String)
         savefile = path
@@ -58,6 +59,13 @@ Public Class Form1
             FileGet(filenum, X(1, I), 720 + 2 * I)
             FileGet(filenum, Y(1, I), 721 + 2 * I)
         Next I
+        FileGet(filenum, D(16), 93)
+        For I = 0 To 11
+            FileGet(filenum, X(0, I), 14 + 2 * I)
+            FileGet(filenum, Y(0, I), 15 + 2 * I)
+            FileGet(filenum, X(2, I), 94 + 2 * I)
+            FileGet(filenum, Y(2, I), 95 + 2 * I)
+        Next I
         FileClose(filenum)
         NEWF = 9999
         NEW2 = 9999 : NEW3 = 9999 : NEW4 = 9999 : NEW5 = 9999 : NEW6 = 9999 : NEW7 = 9999
@@ -68,9 +76,6 @@ Public Class Form1
         Using fcenter As New Form2
             fcenter.ShowDialog()
         End Using
-        ' Once the basic data of a new file are saved, the forms read the file as they would an
-        ' opened one.
-        If NEWF = 999999 And NEW2 = 9999 Then NEWF = 9999
     End Sub
 
     Private Sub Button104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button104.Click

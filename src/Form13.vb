@@ -26,6 +26,10 @@ Public Class Form13
 
     Private Sub Button1301_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1301.Click
 
+        If IsNumeric(TextBox1303.Text) = False Then
+            MsgBox("可能揚水量は数値を入力して下さい")
+            Exit Sub
+        End If
         PONP = TextBox1302.Text
         D(17) = TextBox1303.Text
 

@@ -157,8 +157,9 @@ Public Class Form2
         FilePut(filenum, EIKYO, 81)
         FilePut(filenum, SE(0), 140)
         FileClose(filenum)
-        ' NEW2 becomes 9999 only after a completed save.
+        ' NEW2 becomes 9999 only after a completed save, and a new file is then read as an opened one.
         NEW2 = 9999
+        If NEWF = 999999 Then NEWF = 9999
         Me.Close()
 
     End Sub

@@ -69,9 +69,15 @@ Public Class Form21
     ''' velocity against the critical velocity, and the screen capacity, by the formulas its pages
     ''' print (GOPRI PD27 to PD34).
     ''' </summary>
-    Private Sub FORM21CALC()
+    Private Function FORM21CALC() As Boolean
         Dim V2G, UC2 As Double
 
+        For I = 2101 To 2125
+            If IsNumeric(Controls.Find("TextBox" & I, True)(0).Text) = False Then
+                MsgBox("数値を入力して下さい")
+                Return False
+            End If
+        Next I
         SE(3) = TextBox2101.Text
         SE(4) = TextBox2102.Text
         SE(5) = TextBox2103.Text
@@ -144,8 +150,9 @@ Public Class Form21
         SE(51) = SE(41) - SE(43)
 
         FORM21SHOW()
+        Return True
 
-    End Sub
+    End Function
 
     Private Sub FORM21SHOW()
 
@@ -184,7 +191,7 @@ Public Class Form21
 
     Private Sub Button2101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2101.Click
 
-        FORM21CALC()
+        If FORM21CALC() = False Then Exit Sub
 
         ' SE(0) belongs to Form2 and stays as it is.
         filenum = FreeFile()

@@ -18,12 +18,14 @@ Public Class Form8
         Me.Close()
         Dim fcenter As New Form9
         fcenter.ShowDialog()
+        fcenter.Dispose()
     End Sub
 
     Private Sub Button802_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button802.Click
         Me.Close()
         Dim fcenter As New Form10
         fcenter.ShowDialog()
+        fcenter.Dispose()
         ' This runs only after Form10's dialog has closed, so frm10 is still unset while Form10 is
         ' open.
         frm10 = True
@@ -35,6 +37,7 @@ Public Class Form8
 
         Dim fcenter As New Form11
         fcenter.ShowDialog()
+        fcenter.Dispose()
 
     End Sub
 
@@ -42,6 +45,7 @@ Public Class Form8
         Me.Close()
         Dim fcenter As New Form12
         fcenter.ShowDialog()
+        fcenter.Dispose()
     End Sub
 
     Private Sub Button805_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button805.Click
@@ -49,6 +53,7 @@ Public Class Form8
         Me.Close()
         Dim fcenter As New Form13
         fcenter.ShowDialog()
+        fcenter.Dispose()
 
     End Sub
 
@@ -66,5 +71,6 @@ Public Class Form8
         Me.Close()
         Dim fcenter As New Form21
         fcenter.ShowDialog()
+        fcenter.Dispose()
     End Sub
 End Class

@@ -221,7 +221,7 @@ Private Sub PrintDocument33_PrintPage(ByVal sender As Object, ByVal e As System.
                     ' and d = 0.303 uses 134.6 rather than 80.9. A zero or negative d falls into
                     ' the first clause.
                     Case 0.0065 To 0.0565
-                        PP = Math.Sqrt((8.41 * SE(36) ^ (11 / 32)))
+                        PP = 8.41 * SE(36) ^ (11 / 32)
                         SF3 = Format((PP), " ##0.00000")
                         PTEXT(5) = "0.0065 cm ≦ ｄ ≦ 0.0565 cm"
                         PTEXT(6) = "ｕc  ＝ 8.41ｄ "
@@ -274,7 +274,7 @@ Private Sub PrintDocument33_PrintPage(ByVal sender As Object, ByVal e As System.
                         TextSize = .MeasureString(PTEXT(15), FONTAP)
                         LINE6 = TextSize.Width
                     Case 0.118 To 0.303
-                        PP = Math.Sqrt((134.6 * SE(36) ^ (31 / 32)))
+                        PP = 134.6 * SE(36) ^ (31 / 32)
                         SF3 = Format((PP), " ##0.00000")
                         PTEXT(5) = "0.118 cm ≦ ｄ ≦ 0.303 cm"
                         PTEXT(6) = "ｕc  ＝ 134.6ｄ "

@@ -11,7 +11,7 @@ Public Class Form10Tests
                                           Math.Sqrt(425), Math.Sqrt(275), Math.Sqrt(125), 15 - 5 * Math.Sqrt(2)}
 
     Private Sub Form9Results()
-        Drive(Of Form9)(Sub() Call New Form9().ShowDialog(),
+        Drive(Of Form9)(Sub() ShowModal(New Form9),
             Sub(f)
                 f.Button901.PerformClick()
                 f.Button902.PerformClick()
@@ -19,7 +19,7 @@ Public Class Form10Tests
     End Sub
 
     Private Sub Calculate()
-        Drive(Of Form10)(Sub() Call New Form10().ShowDialog(),
+        Drive(Of Form10)(Sub() ShowModal(New Form10),
             Sub(f)
                 f.Button1003.PerformClick()
                 f.Close()
@@ -31,7 +31,7 @@ Public Class Form10Tests
         Dim main = Steady(True)
         Form9Results()
         Dim Ri = Rec(119), Qw = Rec(132)
-        Drive(Of Form10)(Sub() Call New Form10().ShowDialog(),
+        Drive(Of Form10)(Sub() ShowModal(New Form10),
             Sub(f)
                 f.Button1003.PerformClick()
                 Assert.Equal("14.092", f.TextBox1005.Text)
@@ -60,7 +60,7 @@ Public Class Form10Tests
 
         main.OpenFile(savefile)
         C(24) = 0 : SX(0, 1) = 0
-        Drive(Of Form10)(Sub() Call New Form10().ShowDialog(),
+        Drive(Of Form10)(Sub() ShowModal(New Form10),
             Sub(f)
                 Assert.Equal("14.092", f.TextBox1005.Text)
                 Assert.Equal("2.456", f.TextBox1006.Text)

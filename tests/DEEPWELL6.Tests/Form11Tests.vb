@@ -7,12 +7,12 @@ Public Class Form11Tests
 
     ''' <summary>Form9 and Form10 run and save their results, as Form8 would open them.</summary>
     Private Sub Results()
-        Drive(Of Form9)(Sub() Call New Form9().ShowDialog(),
+        Drive(Of Form9)(Sub() ShowModal(New Form9),
             Sub(f)
                 f.Button901.PerformClick()
                 f.Button902.PerformClick()
             End Sub)
-        Drive(Of Form10)(Sub() Call New Form10().ShowDialog(),
+        Drive(Of Form10)(Sub() ShowModal(New Form10),
             Sub(f)
                 f.Button1003.PerformClick()
                 f.Button1001.PerformClick()
@@ -22,7 +22,7 @@ Public Class Form11Tests
     ''' <summary>Presses 計算処理 and OK; returns the first row of the table it showed.</summary>
     Private Function Calc(ByVal unsteady As Boolean) As String()
         Dim row As String() = Nothing
-        Drive(Of Form11)(Sub() Call New Form11().ShowDialog(),
+        Drive(Of Form11)(Sub() ShowModal(New Form11),
             Sub(f)
                 Assert.Equal(unsteady, f.TabPage1102.Enabled)
                 Assert.Equal(Not unsteady, f.TabPage1101.Enabled)
@@ -66,7 +66,7 @@ Public Class Form11Tests
 
         ' Opened again, it shows what was saved.
         main.OpenFile(savefile)
-        Drive(Of Form11)(Sub() Call New Form11().ShowDialog(),
+        Drive(Of Form11)(Sub() ShowModal(New Form11),
             Sub(f)
                 Assert.Equal({"5.000", "10.000", Fmt(1.2 * Qb / 8)}, {f.TextBox1101.Text, f.TextBox1102.Text, f.TextBox1103.Text})
                 Assert.Equal(8, f.DataGridView1101.Rows.Count)

@@ -25,7 +25,7 @@ Public Class Form21Tests
             End Sub)
         Put(138, 0.6)
         Put(706, 2.5)
-        Drive(Of Form21)(Sub() Call New Form21().ShowDialog(),
+        Drive(Of Form21)(Sub() ShowModal(New Form21),
             Sub(f)
                 Assert.Equal("0.60000", f.TextBox2111.Text)
                 Assert.Equal("2.500", f.TextBox2109.Text)
@@ -70,7 +70,7 @@ Public Class Form21Tests
         Assert.Equal(5.0, Rec(191))
         Assert.Equal(1.0, Rec(140))
         main.OpenFile(savefile)
-        Drive(Of Form21)(Sub() Call New Form21().ShowDialog(),
+        Drive(Of Form21)(Sub() ShowModal(New Form21),
             Sub(f)
                 Assert.Equal("30.000", f.TextBox2101.Text)
                 Assert.Equal("0.10000", f.TextBox2117.Text)
@@ -90,7 +90,7 @@ Public Class Form21Tests
     <Fact>
     Public Sub CriticalVelocityBands()
         Dim main = NewProject()
-        Drive(Of Form21)(Sub() Call New Form21().ShowDialog(),
+        Drive(Of Form21)(Sub() ShowModal(New Form21),
             Sub(f)
                 f.TextBox2102.Text = "0.1"
                 ' uc in m/sec: 0.012120, 0.017697, 0.025475, 0.065065, 0.063600.
@@ -112,7 +112,7 @@ Public Class Form21Tests
     <Fact>
     Public Sub HeadAndScreenVerdicts()
         Dim main = NewProject()
-        Drive(Of Form21)(Sub() Call New Form21().ShowDialog(),
+        Drive(Of Form21)(Sub() ShowModal(New Form21),
             Sub(f)
                 f.CheckBox2101.Checked = False
                 f.CheckBox2105.Checked = False
@@ -129,6 +129,23 @@ Public Class Form21Tests
                 Next
                 f.Close()
             End Sub)
+    End Sub
+
+    ''' <summary>Issue 13: an empty number box is refused with a message, and nothing is saved.</summary>
+    <Fact>
+    Public Sub EmptyNumberIsRefused()
+        NewProject()
+        Drive(Of Form21)(Sub() ShowModal(New Form21),
+            Sub(f)
+                f.TextBox2102.Text = "0.1"
+                f.TextBox2103.Text = ""
+                f.Button2103.PerformClick()
+                f.Button2101.PerformClick()
+                Assert.Equal({"数値を入力して下さい", "数値を入力して下さい"}, Shown)
+                Assert.True(f.Visible)
+                f.Close()
+            End Sub)
+        Assert.Equal(0.0, Rec(142))
     End Sub
 
 End Class

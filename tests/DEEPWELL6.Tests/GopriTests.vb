@@ -141,6 +141,25 @@ Public Class GopriTests
             End Sub)
     End Sub
 
+    ''' <summary>Issue 14: the uc² line of (3) 掃流限界流速 by 岩垣公式 shows uc², for d in each power-law band.</summary>
+    <Fact>
+    Public Sub CriticalVelocityPageShowsUcSquared()
+        Dim main = Projects.Unsteady()
+        Put(140, 1.0#)
+        For Each grain As Double In {0.05, 0.2}
+            Put(176, grain)
+            Drive(Of GOPRI)(Sub() main.Button110.PerformClick(),
+                Sub(f)
+                    f.NumericUpDown1.Value = 27
+                    Assert.Equal("34", DocNo(f))
+                    Render()
+                    Dim text = CType(GetType(GOPRI).GetField("PTEXT", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), String())
+                    Assert.Equal(If(grain = 0.05, " ＝  3.00308 cm2 /sec2", " ＝  28.30857 cm2 /sec2"), text(14))
+                    f.Close()
+                End Sub)
+        Next
+    End Sub
+
     ''' <summary>Lets the preview draw its page (an error in a page shows a message box).</summary>
     Private Sub Render()
         For n As Integer = 1 To 25

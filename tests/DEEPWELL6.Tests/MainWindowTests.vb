@@ -170,6 +170,41 @@ Public Class MainWindowTests
         Reopen(Of Form7)(main.Button108, Sub(f) Assert.Equal("50.000", f.TextBox704.Text))
     End Sub
 
+    ''' <summary>Issue 12: a restarted program knows only what OpenFile reads.</summary>
+    Private Shared Sub Restart()
+        Array.Clear(X, 0, X.Length)
+        Array.Clear(Y, 0, Y.Length)
+        D(16) = 0
+    End Sub
+
+    <Fact>
+    Public Sub ReopenedOutlineWithoutWellsOpensForm6()
+        Dim main = BasicData(False, False)
+        Restart()
+        main.OpenFile(savefile)
+        Reopen(Of Form6)(main.Button106, Sub(f) Assert.Equal(20.0#, X(0, 2)))
+    End Sub
+
+    <Fact>
+    Public Sub OpenFileLoadsTheOutlineAndTheCheckPoints()
+        Dim main = Steady(True)
+        Restart()
+        main.OpenFile(savefile)
+        Assert.Equal({20, 20, 2, 10, 40, 50, 10}, {X(0, 2), Y(0, 2), D(16), X(2, 0), Y(2, 0), X(2, 1), Y(2, 1)})
+    End Sub
+
+    <Fact>
+    Public Sub BasicDataSavedFromARedirectEndsTheNewFile()
+        Dim main = NewProject()
+        Drive(Of Form2)(Sub() main.Button104.PerformClick(),
+            Sub(f)
+                f.TextBox201.Text = "テスト工事"
+                f.Radio201.Checked = True
+                f.Button201.PerformClick()
+            End Sub)
+        Reopen(Of Form2)(main.Button103, Sub(f) Assert.Equal("テスト工事", f.TextBox201.Text))
+    End Sub
+
     Private Class RoundedComparer
         Implements IEqualityComparer(Of Double)
         Public Overloads Function Equals(ByVal a As Double, ByVal b As Double) As Boolean Implements IEqualityComparer(Of Double).Equals

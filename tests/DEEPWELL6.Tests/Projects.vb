@@ -37,7 +37,8 @@ Public Module Projects
         Return Wells(main, typedR)
     End Function
 
-    Private Function BasicData(ByVal unsteady As Boolean, ByVal typedR As Boolean) As Form1
+    ''' <summary>Form2 and Form3 only: the 20 m square and no wells.</summary>
+    Public Function BasicData(ByVal unsteady As Boolean, ByVal typedR As Boolean) As Form1
         Dim main = NewProject()
         Drive(Of Form2)(Sub() main.Button103.PerformClick(),
             Sub(f)

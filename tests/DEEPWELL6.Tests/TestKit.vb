@@ -79,6 +79,12 @@ Public Module TestKit
         hit.PerformClick()
     End Sub
 
+    ''' <summary>Shows f modally and disposes it, as the menu does.</summary>
+    Public Sub ShowModal(ByVal f As Form)
+        f.ShowDialog()
+        f.Dispose()
+    End Sub
+
     ''' <summary>Record n of the project file, as a Double.</summary>
     Public Function Rec(ByVal n As Integer) As Double
         Dim v As Double
