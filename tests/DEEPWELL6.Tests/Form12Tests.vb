@@ -89,11 +89,4 @@ Public Class Form12Tests
         Next
     End Sub
 
-    Private Sub Put(ByVal n As Integer, ByVal v As Double)
-        Dim fn As Integer = FreeFile()
-        FileOpen(fn, savefile, OpenMode.Random)
-        FilePut(fn, v, n)
-        FileClose(fn)
-    End Sub
-
 End Class

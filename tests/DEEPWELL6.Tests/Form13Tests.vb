@@ -1,13 +1,5 @@
 Public Class Form13Tests
 
-    ''' <summary>Writes a record that a form not yet in the build would write (C(32), U(36), D(0)).</summary>
-    Private Sub Put(ByVal n As Integer, ByVal v As Double)
-        Dim fn As Integer = FreeFile()
-        FileOpen(fn, savefile, OpenMode.Random)
-        FilePut(fn, v, n)
-        FileClose(fn)
-    End Sub
-
     <Fact>
     Public Sub PumpChosenAndShownAgain()
         Dim main = NewProject()

@@ -1,19 +1,5 @@
 Public Class Form21Tests
 
-    ''' <summary>Writes a record that a form not yet in the build would write (C(32) of the calc form).</summary>
-    Private Sub Put(ByVal n As Integer, ByVal v As Double)
-        Dim fn As Integer = FreeFile()
-        FileOpen(fn, savefile, OpenMode.Random)
-        FilePut(fn, v, n)
-        FileClose(fn)
-    End Sub
-
-    Private Sub Fill(ByVal ParamArray boxes() As Object)
-        For n = 0 To boxes.Length - 1 Step 2
-            DirectCast(boxes(n), TextBox).Text = boxes(n + 1)
-        Next n
-    End Sub
-
     <Fact>
     Public Sub DesignComputedSavedAndShownAgain()
         Dim main = NewProject()
@@ -29,12 +15,12 @@ Public Class Form21Tests
             Sub(f)
                 Assert.Equal("0.60000", f.TextBox2111.Text)
                 Assert.Equal("2.500", f.TextBox2109.Text)
-                Fill(f.TextBox2101, "30", f.TextBox2102, "0.1", f.TextBox2103, "5", f.TextBox2104, "2",
-                     f.TextBox2105, "1", f.TextBox2106, "1", f.TextBox2107, "1", f.TextBox2108, "100",
-                     f.TextBox2110, "30", f.TextBox2112, "15", f.TextBox2113, "5", f.TextBox2114, "0.3",
-                     f.TextBox2115, "20", f.TextBox2116, "30", f.TextBox2117, "0.1", f.TextBox2118, "20",
-                     f.TextBox2119, "2", f.TextBox2121, "0.17", f.TextBox2122, "0.12", f.TextBox2123, "0.2",
-                     f.TextBox2124, "1.5")
+                Fill(f, "TextBox2101", "30", "TextBox2102", "0.1", "TextBox2103", "5", "TextBox2104", "2",
+                     "TextBox2105", "1", "TextBox2106", "1", "TextBox2107", "1", "TextBox2108", "100",
+                     "TextBox2110", "30", "TextBox2112", "15", "TextBox2113", "5", "TextBox2114", "0.3",
+                     "TextBox2115", "20", "TextBox2116", "30", "TextBox2117", "0.1", "TextBox2118", "20",
+                     "TextBox2119", "2", "TextBox2121", "0.17", "TextBox2122", "0.12", "TextBox2123", "0.2",
+                     "TextBox2124", "1.5")
                 f.RadioButton2102.Checked = True
                 f.Button2101.PerformClick()
             End Sub)
@@ -116,10 +102,10 @@ Public Class Form21Tests
             Sub(f)
                 f.CheckBox2101.Checked = False
                 f.CheckBox2105.Checked = False
-                Fill(f.TextBox2102, "0.1", f.TextBox2118, "20", f.TextBox2119, "2", f.TextBox2113, "5",
-                     f.TextBox2114, "0.3", f.TextBox2115, "20", f.TextBox2116, "30", f.TextBox2125, "0.02")
+                Fill(f, "TextBox2102", "0.1", "TextBox2118", "20", "TextBox2119", "2", "TextBox2113", "5",
+                     "TextBox2114", "0.3", "TextBox2115", "20", "TextBox2116", "30", "TextBox2125", "0.02")
                 For Each r As String() In {New String() {"22", "0.339", "ＯＫ", "ＯＫ"}, New String() {"21.999", "0.34", "ＮＧ", "ＮＧ"}}
-                    Fill(f.TextBox2110, r(0), f.TextBox2111, r(1))
+                    Fill(f, "TextBox2110", r(0), "TextBox2111", r(1))
                     f.Button2103.PerformClick()
                     Assert.Equal("22.000", f.TextBox2142.Text)
                     Assert.Equal(r(2), f.TextBox2143.Text)

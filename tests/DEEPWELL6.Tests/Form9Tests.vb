@@ -115,11 +115,4 @@ Public Class Form9Tests
         Return v
     End Function
 
-    Private Sub Put(ByVal n As Integer, ByVal v As Double)
-        Dim fn As Integer = FreeFile()
-        FileOpen(fn, savefile, OpenMode.Random)
-        FilePut(fn, v, n)
-        FileClose(fn)
-    End Sub
-
 End Class

@@ -176,14 +176,6 @@ Public Class GopriTests
         Return ""
     End Function
 
-    ''' <summary>Writes a record that a form not in these projects would write.</summary>
-    Private Sub Put(ByVal n As Integer, ByVal v As Double)
-        Dim fn As Integer = FreeFile()
-        FileOpen(fn, savefile, OpenMode.Random)
-        FilePut(fn, v, n)
-        FileClose(fn)
-    End Sub
-
     Private Function Pdfs() As String()
         IO.Directory.CreateDirectory(PdfDir)
         Return IO.Directory.GetFiles(PdfDir, "*.pdf")

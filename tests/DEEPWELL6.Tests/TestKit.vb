@@ -85,6 +85,14 @@ Public Module TestKit
         f.Dispose()
     End Sub
 
+    ''' <summary>Writes record n of the project file, as a form not driven by the test would.</summary>
+    Public Sub Put(ByVal n As Integer, ByVal v As Double)
+        Dim fn As Integer = FreeFile()
+        FileOpen(fn, savefile, OpenMode.Random)
+        FilePut(fn, v, n)
+        FileClose(fn)
+    End Sub
+
     ''' <summary>Record n of the project file, as a Double.</summary>
     Public Function Rec(ByVal n As Integer) As Double
         Dim v As Double
