@@ -268,7 +268,7 @@ Label1:
                 Q11 = Math.Log(2.25 / (4 * U1))
                 ' 0.0796 is about 1/(4*pi).
                 S = 0.0796 * Q * Q11 / T(19)
-                H(I, 3) = H(I, 3) + S
+                If L11 > 0 Then H(I, 3) = H(I, 3) + S
             Next
             ' Same row layout as the steady-state table: number, X, Y, drawdown.
             H(I, 0) = I + 1
