@@ -196,8 +196,11 @@ Partial Public Class Form12
         ' The Graphics is released before the bitmap is handed to the picture box; the bitmap
         ' itself stays in use as the image.
         G5.Dispose()
+        SB6.Dispose()
 
+        Dim oldImage As Image = PictureBox1201.Image
         PictureBox1201.Image = bmp
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
     End Sub
 
