@@ -19,6 +19,7 @@ Public Class Form18
     Private Const SWP_NOACTIVATE As Integer = &H10
 
     Private intHookProcHandle As Integer
+    Private hookProc As tagCBTProc
 
     ' ハンドルを返す
     Declare Function GetWindowLong Lib "user32.dll" _
@@ -188,6 +189,16 @@ Public Class Form18
             Z(1) = D(21)
             Z(2) = D(22)
         Else
+            If IsNumeric(TextBox702.Text) = False Then
+                MsgBox("X座標は数値を入力してください")
+                FileClose(filenum)
+                Exit Sub
+            End If
+            If IsNumeric(TextBox703.Text) = False Then
+                MsgBox("Y座標は数値を入力してください")
+                FileClose(filenum)
+                Exit Sub
+            End If
             Z(1) = TextBox702.Text
             Z(2) = TextBox703.Text
         End If
@@ -230,7 +241,8 @@ Public Class Form18
 
         ' The CBT hook on this thread lets CBTProc move the next window activated, which is the
         ' message box below.
-        intHookProcHandle = SetWindowsHookEx(WH_CBT, AddressOf CBTProc, HWND, THREAD_ID)
+        hookProc = AddressOf CBTProc
+        intHookProcHandle = SetWindowsHookEx(WH_CBT, hookProc, HWND, THREAD_ID)
 
         If intHookProcHandle Then
 
@@ -347,8 +359,11 @@ Public Class Form18
         g.DrawEllipse(Pens.Black, X1 - 4, Y1 - 4, 8, 8)
         g.DrawString(TBNO, Me.Font, sampleBrush, X1 - 6, Y1 - 16)
         g.Dispose()
+        sampleBrush.Dispose()
 
+        Dim oldImage As System.Drawing.Image = PictureBox701.Image
         PictureBox701.Image = image
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
 #End Region
@@ -373,22 +388,24 @@ Public Class Form18
         Next
 
         SSCALE = 1
-        If XMAX > XMAX2 Then
-            XSCALE = 200 / XMAX
-        Else
-            XSCALE = 200 / XMAX2
-        End If
-        If YMAX > YMAX2 Then
-            YSCALE = 200 / YMAX
-        Else
-            YSCALE = 200 / YMAX2
-        End If
-        ' The smaller factor wins so both axes fit. For maximum X 50 and Y 40, XSCALE is 4 and
-        ' YSCALE is 5, so SSCALE is 4*GSCALE and X spans 200 px.
-        If XSCALE > YSCALE Then
-            SSCALE = YSCALE * GSCALE
-        Else
-            SSCALE = XSCALE * GSCALE
+        If XMAX > 0 Or XMAX2 > 0 Or YMAX > 0 Or YMAX2 > 0 Then
+            If XMAX > XMAX2 Then
+                XSCALE = 200 / XMAX
+            Else
+                XSCALE = 200 / XMAX2
+            End If
+            If YMAX > YMAX2 Then
+                YSCALE = 200 / YMAX
+            Else
+                YSCALE = 200 / YMAX2
+            End If
+            ' The smaller factor wins so both axes fit. For maximum X 50 and Y 40, XSCALE is 4 and
+            ' YSCALE is 5, so SSCALE is 4*GSCALE and X spans 200 px.
+            If XSCALE > YSCALE Then
+                SSCALE = YSCALE * GSCALE
+            Else
+                SSCALE = XSCALE * GSCALE
+            End If
         End If
         drawflag = True
         Call GraphicsRedraw()
@@ -398,9 +415,9 @@ Public Class Form18
 #Region "KeyPress"
     Private Sub TextBox702_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox702.KeyPress
 
-        ' Only digits and '.' reach the box; '-' is refused, which keeps typed coordinates
+        ' Only digits, '.' and Backspace reach the box; '-' is refused, which keeps typed coordinates
         ' non-negative.
-        If (e.KeyChar < "0"c OrElse "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c OrElse "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -412,7 +429,7 @@ Public Class Form18
 
     Private Sub TextBox703_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox703.KeyPress
 
-        If (e.KeyChar < "0"c OrElse "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c OrElse "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
