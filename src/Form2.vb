@@ -132,8 +132,10 @@ Public Class Form2
             SE(0) = 1.0#
         End If
         ' Unsteady flow requires SANTEI and EIKYO both 0. MsgBox returns 1 for OK, so any warning
-        ' shown cancels the save. Msg is then reset so a leftover 1 can't cancel a later save.
+        ' shown cancels the save. Msg is reset before and after, so a 1 left by another message
+        ' box can't cancel a save.
         If D(0) = 2.0# Then
+            Msg = 10
             If SANTEI = 1.0# Then
                 Msg = MsgBox("非定常の場合は帯水層全体の平均を選んでください", , "全体の平均透水係数の算定方法の入力ミス")
             End If
@@ -147,16 +149,19 @@ Public Class Form2
         End If
         filenum = FreeFile()
         FileOpen(filenum, savefile, OpenMode.Random, Access:=OpenAccess.Default, Share:=OpenShare.Default, RecordLength:=-1)
-        FilePut(filenum, TITLE, 1, False)
-        FilePut(filenum, PONP, 2, False)
-        For I = 0 To 3
-            J = I + 3
-            FilePut(filenum, D(I), J)
-        Next I
-        FilePut(filenum, SANTEI, 80)
-        FilePut(filenum, EIKYO, 81)
-        FilePut(filenum, SE(0), 140)
-        FileClose(filenum)
+        Try
+            FilePut(filenum, TITLE, 1, False)
+            FilePut(filenum, PONP, 2, False)
+            For I = 0 To 3
+                J = I + 3
+                FilePut(filenum, D(I), J)
+            Next I
+            FilePut(filenum, SANTEI, 80)
+            FilePut(filenum, EIKYO, 81)
+            FilePut(filenum, SE(0), 140)
+        Finally
+            FileClose(filenum)
+        End Try
         ' NEW2 becomes 9999 only after a completed save, and a new file is then read as an opened one.
         NEW2 = 9999
         If NEWF = 999999 Then NEWF = 9999
