@@ -15,6 +15,7 @@ Public Class Form3
     Private Const SWP_NOZORDER = &H4
     Private Const SWP_NOACTIVATE = &H10
     Private intHookProcHandle As Integer
+    Private hookProc As tagCBTProc
     Public Declare Function GetWindowLong Lib "user32.dll" _
    Alias "GetWindowLongA" (ByVal hWnd As IntPtr, ByVal nIndex As Integer) As IntPtr
     Public Declare Function GetCurrentThreadId Lib "kernel32.dll" () As Integer
@@ -189,7 +190,6 @@ Public Class Form3
                 End If
                 'D(4)は仮想井戸半径
                 D(4) = CDbl(TextBox302.Text)
-                FilePut(1, D(4), 7)
             End If
         End If
         '
@@ -201,17 +201,16 @@ Public Class Form3
         Msg = 0
         'D(5)は、Ｘ、Ｙ座標値入力点（変化点）数
         D(5) = CDbl(TextBox303.Text)
-        ' Fewer than three points cannot enclose an area. This box's only answer is OK (1), which
-        ' the next test relies on.
-        If D(5) < 3 Then
-            Msg = MsgBox("変化点数は3以上です", MsgBoxStyle.OkOnly, "変化点数入力ミス")
+        ' Fewer than three points cannot enclose an area, and there are boxes for twelve whole
+        ' points. This box's only answer is OK (1), which the next test relies on.
+        If D(5) < 3 Or D(5) > 12 Or D(5) <> Int(D(5)) Then
+            Msg = MsgBox("変化点数は3以上12以下の整数です", MsgBoxStyle.OkOnly, "変化点数入力ミス")
         End If
         If Msg = 1 Then
             Call TextBoxCls()
             FileClose(filenum)
             Exit Sub
         End If
-        FilePut(1, D(5), 8)
         '
         ' 変化点No(1~12)に対するX、Y座標のエラーチェック
         '
@@ -403,7 +402,8 @@ L0:
         intThreadId = GetCurrentThreadId()
         ' The CBT hook is set only on this thread, so it catches the activation of the
         ' confirmation box shown just below and lets CBTProc move that box beside the form.
-        intHookProcHandle = SetWindowsHookEx(WH_CBT, AddressOf CBTProc, intInstance, intThreadId)
+        hookProc = AddressOf CBTProc
+        intHookProcHandle = SetWindowsHookEx(WH_CBT, hookProc, intInstance, intThreadId)
         ' If the hook cannot be set, the confirmation box is never shown. Msg then stays 0 from
         ' the count check, which is not 7, so the results are still calculated and saved.
         If intHookProcHandle = 0 Then GoTo CBT_Over
@@ -458,8 +458,8 @@ CBT_Over:
         ' D(9)は周長からの等価半径、D(7)は周長
         D(9) = D(7) / (2 * System.Math.PI)
         'D(21)は、X図心座標、D(22)は、Y図心座標
-        D(21) = GX / (-2 * D(6))
-        D(22) = GY / (2 * D(6))
+        D(21) = GX / (-A)
+        D(22) = GY / A
         ' D(10)は最終的に採用する等価半径
         If D(1) = 2 Then
             D(10) = D(8)
@@ -563,7 +563,10 @@ CBT_Over:
             g.DrawString(TBNO, Me.Font, brushBlack, X1, Y1)
         Next I
         g.Dispose()
+        brushBlack.Dispose()
+        Dim oldImage As Image = PictureBox301.Image
         PictureBox301.Image = clipping
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
     Private Sub GraphicsCALC()
         XMAX = 0
@@ -591,10 +594,10 @@ CBT_Over:
         Call GraphicsRedraw()
     End Sub
     Private Sub TextBox302_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox302.KeyPress
-        ' Only digits and "." get through, so negative coordinates cannot be typed, in line with
+        ' Only digits, "." and Backspace get through, so negative coordinates cannot be typed, in line with
         ' entry in the first quadrant. Enter (code 13) is below "0", so it is also swallowed
         ' before the focus moves on.
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
 
@@ -605,7 +608,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox303_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox303.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -613,7 +616,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox304_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox304.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -621,7 +624,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox305_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox305.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -629,7 +632,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox306_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox306.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -637,7 +640,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox307_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox307.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -645,7 +648,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox308_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox308.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -653,7 +656,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox309_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox309.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -661,7 +664,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox310_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox310.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -669,7 +672,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox311_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox311.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -677,7 +680,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox312_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox312.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -685,7 +688,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox313_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox313.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -693,7 +696,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox314_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox314.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -701,7 +704,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox315_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox315.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -709,7 +712,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox316_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox316.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -717,7 +720,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox317_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox317.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -725,7 +728,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox318_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox318.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -733,7 +736,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox319_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox319.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -741,7 +744,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox320_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox320.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -749,7 +752,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox321_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox321.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -757,7 +760,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox322_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox322.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -765,7 +768,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox323_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox323.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -773,7 +776,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox324_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox324.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -781,7 +784,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox325_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox325.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -789,7 +792,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox326_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox326.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -797,7 +800,7 @@ CBT_Over:
         End If
     End Sub
     Private Sub TextBox327_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox327.KeyPress
-        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." Then   ' 0 ~ 9 以外だったら
+        If (e.KeyChar < Chr(48) Or Chr(57) < e.KeyChar) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then   ' 0 ~ 9 以外だったら
             e.Handled = True                                ' イベントをキャンセル
         End If
         ' From the last Y box, Enter returns to X1.
