@@ -36,6 +36,7 @@ Public Class Form4
     ''' Handle returned by SetWindowsHookEx. CBTProc uses it to unhook itself.
     ''' </summary>
     Private intHookProcHandle As Integer
+    Private cbtProcDelegate As tagCBTProc
     ' フォームのインスタンスを取得
     Public Shared ReadOnly Property Instance As Form4
         Get
@@ -247,6 +248,7 @@ Public Class Form4
 
         ' The sign checks only warn and do not stop, so every negative field is reported before
         ' the single exit below.
+        Msg = 10
         If C(1) < 0 Then
             Msg = MsgBox("深さは+で入力です", 0, "地表面から初期水位までの深さ入力ミス")
         End If
@@ -317,64 +319,64 @@ Public Class Form4
             DT(1, 0) = 0
             DT(1, 1) = 0
         Else
-            DT(1, 0) = TextBox3.Text
-            DT(1, 1) = TextBox4.Text
+            If IsNumeric(TextBox3.Text) Then DT(1, 0) = TextBox3.Text
+            If IsNumeric(TextBox4.Text) Then DT(1, 1) = TextBox4.Text
         End If
         If TextBox5.Text = "" Then
             DT(2, 0) = 0
             DT(2, 1) = 0
         Else
-            DT(2, 0) = TextBox5.Text
-            DT(2, 1) = TextBox6.Text
+            If IsNumeric(TextBox5.Text) Then DT(2, 0) = TextBox5.Text
+            If IsNumeric(TextBox6.Text) Then DT(2, 1) = TextBox6.Text
         End If
         If TextBox7.Text = "" Then
             DT(3, 0) = 0
             DT(3, 1) = 0
         Else
-            DT(3, 0) = TextBox7.Text
-            DT(3, 1) = TextBox8.Text
+            If IsNumeric(TextBox7.Text) Then DT(3, 0) = TextBox7.Text
+            If IsNumeric(TextBox8.Text) Then DT(3, 1) = TextBox8.Text
         End If
         If TextBox9.Text = "" Then
             DT(4, 0) = 0
             DT(4, 1) = 0
         Else
-            DT(4, 0) = TextBox9.Text
-            DT(4, 1) = TextBox10.Text
+            If IsNumeric(TextBox9.Text) Then DT(4, 0) = TextBox9.Text
+            If IsNumeric(TextBox10.Text) Then DT(4, 1) = TextBox10.Text
         End If
         If TextBox11.Text = "" Then
             DT(5, 0) = 0
             DT(5, 1) = 0
         Else
-            DT(5, 0) = TextBox11.Text
-            DT(5, 1) = TextBox12.Text
+            If IsNumeric(TextBox11.Text) Then DT(5, 0) = TextBox11.Text
+            If IsNumeric(TextBox12.Text) Then DT(5, 1) = TextBox12.Text
         End If
         If TextBox13.Text = "" Then
             DT(6, 0) = 0
             DT(6, 1) = 0
         Else
-            DT(6, 0) = TextBox13.Text
-            DT(6, 1) = TextBox14.Text
+            If IsNumeric(TextBox13.Text) Then DT(6, 0) = TextBox13.Text
+            If IsNumeric(TextBox14.Text) Then DT(6, 1) = TextBox14.Text
         End If
         If TextBox15.Text = "" Then
             DT(7, 0) = 0
             DT(7, 1) = 0
         Else
-            DT(7, 0) = TextBox15.Text
-            DT(7, 1) = TextBox16.Text
+            If IsNumeric(TextBox15.Text) Then DT(7, 0) = TextBox15.Text
+            If IsNumeric(TextBox16.Text) Then DT(7, 1) = TextBox16.Text
         End If
         If TextBox17.Text = "" Then
             DT(8, 0) = 0
             DT(8, 1) = 0
         Else
-            DT(8, 0) = TextBox17.Text
-            DT(8, 1) = TextBox18.Text
+            If IsNumeric(TextBox17.Text) Then DT(8, 0) = TextBox17.Text
+            If IsNumeric(TextBox18.Text) Then DT(8, 1) = TextBox18.Text
         End If
         If TextBox19.Text = "" Then
             DT(9, 0) = 0
             DT(9, 1) = 0
         Else
-            DT(9, 0) = TextBox19.Text
-            DT(9, 1) = TextBox20.Text
+            If IsNumeric(TextBox19.Text) Then DT(9, 0) = TextBox19.Text
+            If IsNumeric(TextBox20.Text) Then DT(9, 1) = TextBox20.Text
         End If
 
         ' The layers together must reach at least the drawn-down level GL + S. Example: GL = 3 and
@@ -622,19 +624,19 @@ Public Class Form4
         Next
         HDW(0) = C(1)
         ' HDW(i) is the part of layer i above the drawn-down level. It is counted from GL for
-        ' layer 1 and from the layer top for the others. The loop stops at the layer that holds
-        ' the drawn-down level. With HS = 2, 5, 9, GL = 1 and S = 5 this gives HDW = 1, 3, 1,
-        ' which add up to S.
+        ' the layer that holds GL and from the layer top for the ones below it. The loop stops at
+        ' the layer that holds the drawn-down level. With HS = 2, 5, 9, GL = 1 and S = 5 this
+        ' gives HDW = 1, 3, 1, which add up to S.
         For I = 1 To HK(2)
             If C(1) + C(4) < HS(I - 1) Then
-                If I = 1 Then
+                If I = 1 Or I = I3 Then
                     HDW(I) = C(4)
                     Exit For
                 End If
                 HDW(I) = C(1) + C(4) - HS(I - 2)
                 Exit For
             Else
-                If I = 1 Then
+                If I = 1 Or I = I3 Then
                     HDW(I) = HS(I - 1) - C(1)
                 Else
                     HDW(I) = HS(I - 1) - HS(I - 2)
@@ -654,6 +656,10 @@ Public Class Form4
                 HK(3) = DT(0, 1) * C(4)
             End If
         Else
+            If I3 = 0 Then
+                Msg = MsgBox("地層の層厚の合計は地表面から計画水位低下量以上が必要です", 0, "層厚の厚さ等の入力ミス")
+                Exit Sub
+            End If
             If (SANTEIF4 = 0) Then
                 HK(3) = HK(3) + DT(I3 - 1, 1) * HK(4)
 
@@ -731,8 +737,9 @@ Public Class Form4
         '呼び出し元のスレッドのIDを取得
         idThread = GetCurrentThreadId()
         'プロシージャをフックする
+        cbtProcDelegate = New tagCBTProc(AddressOf CBTProc)
         intHookProcHandle = SetWindowsHookEx( _
-          WH_CBT, AddressOf CBTProc, idInst, idThread)
+          WH_CBT, cbtProcDelegate, idInst, idThread)
         ' The confirmation is asked only if the hook was installed. Style 36 is Yes/No with a
         ' question icon.
         If (intHookProcHandle <> 0) Then
@@ -814,7 +821,7 @@ Public Class Form4
         ' Enter is below "0", so it is swallowed too, which keeps the multiline box from taking a
         ' new line; the focus move below still runs. Minus is swallowed as well, so negative
         ' values cannot be typed.
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If C(0) = 1 Then
@@ -828,7 +835,7 @@ Public Class Form4
         End If
     End Sub
     Private Sub TextBox404_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox404.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -837,7 +844,7 @@ Public Class Form4
 
     End Sub
     Private Sub TextBox405_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox405.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -846,7 +853,7 @@ Public Class Form4
 
     End Sub
     Private Sub TextBox406_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox406.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -855,7 +862,7 @@ Public Class Form4
 
     End Sub
     Private Sub TextBox407_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox407.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -864,7 +871,7 @@ Public Class Form4
 
     End Sub
     Private Sub TextBox409_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox409.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -878,7 +885,7 @@ Public Class Form4
     ''' the computed boxes.
     ''' </summary>
     Private Sub Textbox410_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox410.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -888,7 +895,7 @@ Public Class Form4
     End Sub
 
     Private Sub Textbox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -898,7 +905,7 @@ Public Class Form4
     End Sub
 
     Private Sub Textbox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -907,7 +914,7 @@ Public Class Form4
 
     End Sub
     Private Sub Textbox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -916,7 +923,7 @@ Public Class Form4
 
     End Sub
     Private Sub Textbox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -926,7 +933,7 @@ Public Class Form4
     End Sub
 
     Private Sub Textbox5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox5.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -937,7 +944,7 @@ Public Class Form4
 
 
     Private Sub Textbox6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox6.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -947,7 +954,7 @@ Public Class Form4
     End Sub
 
     Private Sub Textbox7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox7.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -957,7 +964,7 @@ Public Class Form4
     End Sub
 
     Private Sub Textbox8_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox8.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -967,7 +974,7 @@ Public Class Form4
     End Sub
 
     Private Sub Textbox9_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox9.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -977,7 +984,7 @@ Public Class Form4
     End Sub
 
     Private Sub Textbox10_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox10.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -986,7 +993,7 @@ Public Class Form4
 
     End Sub
     Private Sub Textbox11_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox11.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -997,7 +1004,7 @@ Public Class Form4
 
 
     Private Sub TextBox12_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox12.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -1006,7 +1013,7 @@ Public Class Form4
 
     End Sub
     Private Sub TextBox13_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox13.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -1015,7 +1022,7 @@ Public Class Form4
 
     End Sub
     Private Sub Textbox14_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox14.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -1025,7 +1032,7 @@ Public Class Form4
     End Sub
 
     Private Sub Textbox15_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox15.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -1035,7 +1042,7 @@ Public Class Form4
     End Sub
 
     Private Sub Textbox16_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox16.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -1045,7 +1052,7 @@ Public Class Form4
     End Sub
 
     Private Sub TextBox17_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox17.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -1055,7 +1062,7 @@ Public Class Form4
     End Sub
 
     Private Sub TextBox18_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox18.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -1064,7 +1071,7 @@ Public Class Form4
 
     End Sub
     Private Sub TextBox19_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox19.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -1076,7 +1083,7 @@ Public Class Form4
     ''' From the last permeability box, Enter wraps back to the first layer row.
     ''' </summary>
     Private Sub TextBox20_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox20.KeyPress
-        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c Then
+        If (e.KeyChar < "0"c Or "9"c < e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Enter) Then
@@ -1262,6 +1269,9 @@ Public Class Form4
             Call gra.DrawString("FL", Me.Font, brs, 180, 130)
             Call gra.DrawString("2Ro", Me.Font, brs, 138, 156)
         End If
+        dasheimer.Dispose()
+        brs.Dispose()
+        gra.Dispose()
     End Sub
     ''' <summary>
     ''' This is the same drawing as the unconfined branch of GraphicsRedraw1, so a change to that
@@ -1343,7 +1353,9 @@ Public Class Form4
         Call gra.DrawString("H", Me.Font, brs, 265, 105)
         Call gra.DrawString("FL", Me.Font, brs, 180, 130)
         Call gra.DrawString("2Ro", Me.Font, brs, 138, 156)
-
+        dasheimer.Dispose()
+        brs.Dispose()
+        gra.Dispose()
     End Sub
     ''' <summary>
     ''' TextBox403 and the layer rows are left as they are.
