@@ -58,6 +58,7 @@ Public Class Form5
     ''' The hook handle is nonzero only while the hook is installed; CBTProc resets it to 0.
     ''' </summary>
     Private intHookProcHandle As Int32
+    Private hookProc As tagCBTProc
 
     ''' <summary>
     ''' Loads the saved record into the shared arrays and the text boxes. The record numbers here
@@ -372,64 +373,64 @@ Public Class Form5
             DT(1, 0) = 0
             DT(1, 1) = 0
         Else
-            DT(1, 0) = CDbl(TextBox3.Text)
-            DT(1, 1) = CDbl(TextBox4.Text)
+            If IsNumeric(TextBox3.Text) Then DT(1, 0) = CDbl(TextBox3.Text)
+            If IsNumeric(TextBox4.Text) Then DT(1, 1) = CDbl(TextBox4.Text)
         End If
         If TextBox5.Text = "" Then
             DT(2, 0) = 0
             DT(2, 1) = 0
         Else
-            DT(2, 0) = CDbl(TextBox5.Text)
-            DT(2, 1) = CDbl(TextBox6.Text)
+            If IsNumeric(TextBox5.Text) Then DT(2, 0) = CDbl(TextBox5.Text)
+            If IsNumeric(TextBox6.Text) Then DT(2, 1) = CDbl(TextBox6.Text)
         End If
         If TextBox7.Text = "" Then
             DT(3, 0) = 0
             DT(3, 1) = 0
         Else
-            DT(3, 0) = CDbl(TextBox7.Text)
-            DT(3, 1) = CDbl(TextBox8.Text)
+            If IsNumeric(TextBox7.Text) Then DT(3, 0) = CDbl(TextBox7.Text)
+            If IsNumeric(TextBox8.Text) Then DT(3, 1) = CDbl(TextBox8.Text)
         End If
         If TextBox9.Text = "" Then
             DT(4, 0) = 0
             DT(4, 1) = 0
         Else
-            DT(4, 0) = CDbl(TextBox9.Text)
-            DT(4, 1) = CDbl(TextBox10.Text)
+            If IsNumeric(TextBox9.Text) Then DT(4, 0) = CDbl(TextBox9.Text)
+            If IsNumeric(TextBox10.Text) Then DT(4, 1) = CDbl(TextBox10.Text)
         End If
         If TextBox11.Text = "" Then
             DT(5, 0) = 0
             DT(5, 1) = 0
         Else
-            DT(5, 0) = CDbl(TextBox11.Text)
-            DT(5, 1) = CDbl(TextBox12.Text)
+            If IsNumeric(TextBox11.Text) Then DT(5, 0) = CDbl(TextBox11.Text)
+            If IsNumeric(TextBox12.Text) Then DT(5, 1) = CDbl(TextBox12.Text)
         End If
         If TextBox13.Text = "" Then
             DT(6, 0) = 0
             DT(6, 1) = 0
         Else
-            DT(6, 0) = CDbl(TextBox13.Text)
-            DT(6, 1) = CDbl(TextBox14.Text)
+            If IsNumeric(TextBox13.Text) Then DT(6, 0) = CDbl(TextBox13.Text)
+            If IsNumeric(TextBox14.Text) Then DT(6, 1) = CDbl(TextBox14.Text)
         End If
         If TextBox15.Text = "" Then
             DT(7, 0) = 0
             DT(7, 1) = 0
         Else
-            DT(7, 0) = CDbl(TextBox15.Text)
-            DT(7, 1) = CDbl(TextBox16.Text)
+            If IsNumeric(TextBox15.Text) Then DT(7, 0) = CDbl(TextBox15.Text)
+            If IsNumeric(TextBox16.Text) Then DT(7, 1) = CDbl(TextBox16.Text)
         End If
         If TextBox17.Text = "" Then
             DT(8, 0) = 0
             DT(8, 1) = 0
         Else
-            DT(8, 0) = CDbl(TextBox17.Text)
-            DT(8, 1) = CDbl(TextBox18.Text)
+            If IsNumeric(TextBox17.Text) Then DT(8, 0) = CDbl(TextBox17.Text)
+            If IsNumeric(TextBox18.Text) Then DT(8, 1) = CDbl(TextBox18.Text)
         End If
         If TextBox19.Text = "" Then
             DT(9, 0) = 0
             DT(9, 1) = 0
         Else
-            DT(9, 0) = CDbl(TextBox19.Text)
-            DT(9, 1) = CDbl(TextBox20.Text)
+            If IsNumeric(TextBox19.Text) Then DT(9, 0) = CDbl(TextBox19.Text)
+            If IsNumeric(TextBox20.Text) Then DT(9, 1) = CDbl(TextBox20.Text)
         End If
         T1 = 0
         For I = 0 To 9
@@ -669,19 +670,19 @@ Public Class Form5
             HDW(I) = 0
         Next I
         HDW(0) = C(1)
-        ' Layer 1 counts from the initial level and the following layers count at full thickness.
+        ' The layer holding the initial level counts from that level and the following layers count at full thickness.
         ' The loop stops at the layer holding the planned level, which counts only down to that
         ' level. Example: GL 2, S 4 and HS = 3, 8 give HDW(1) = 1 and HDW(2) = 3, adding up to S.
         For I = 1 To HK(2)
             If U(0) + U(2) < HS(I - 1) Then
-                If I = 1 Then
+                If I = 1 Or I = I3 Then
                     HDW(I) = U(2)
                 Else
                     HDW(I) = U(0) + U(2) - HS(I - 2)
                 End If
                 Exit For
             Else
-                If I = 1 Then
+                If I = 1 Or I = I3 Then
                     HDW(I) = HS(I - 1) - U(0)
                 Else
                     HDW(I) = HS(I - 1) - HS(I - 2)
@@ -703,6 +704,10 @@ Public Class Form5
                 HK(3) = DT(0, 1) * U(2)
             End If
         Else
+            If I3 = 0 Then
+                Msg = MsgBox("地層の層厚の合計は地表面から計画水位低下量以上が必要です", MsgBoxStyle.OkOnly, "層厚の厚さ等の入力ミス")
+                Exit Sub
+            End If
             If SANTEIF4 = 0 Then
                 HK(3) = HK(3) + DT(I3 - 1, 1) * HK(4)
                 For I = I3 + 1 To I1
@@ -771,8 +776,9 @@ Public Class Form5
         ' A CBT hook on this thread only lets CBTProc move the next window that activates. That
         ' window is the confirmation box opened just below, so the hook has to be installed right
         ' before MsgBox, with nothing else activating in between.
+        hookProc = New tagCBTProc(AddressOf CBTProc)
         intHookProcHandle = SetWindowsHookEx(WH_CBT, _
-                                New tagCBTProc(AddressOf CBTProc), _
+                                hookProc, _
                                 hInst, DLGTHDID)
         ' When the hook cannot be installed the question is not asked. Msg keeps the value from
         ' the earlier prompts, which is never 7 because a No there exits, so the save goes ahead.
@@ -859,12 +865,12 @@ Public Class Form5
 
     Private Sub TextBox501_KeyPress(ByVal sender As Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox501.KeyPress
-        ' Only digits and '.' get through. Everything else is discarded, including Backspace, '-',
+        ' Only digits, '.' and Backspace get through. Everything else is discarded, including '-',
         ' ',' and Return, so negatives cannot be typed and Return never adds a line to these
         ' multiline boxes. Return still moves focus below.
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If U(39) = 1 Then
@@ -884,7 +890,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox503.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -896,7 +902,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox504.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -907,7 +913,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox505.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -919,7 +925,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox506.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -931,7 +937,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox507.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -943,7 +949,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox509.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -955,7 +961,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox510.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -967,7 +973,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox511.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         ' Return leaves the upper inputs for the first layer row.
@@ -980,7 +986,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -992,7 +998,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1004,7 +1010,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1016,7 +1022,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1028,7 +1034,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox5.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1040,7 +1046,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox6.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1052,7 +1058,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox7.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1064,7 +1070,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox8.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1076,7 +1082,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox9.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1088,7 +1094,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox10.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1100,7 +1106,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox11.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1112,7 +1118,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox12.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1124,7 +1130,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox13.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1136,7 +1142,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox14.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1148,7 +1154,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox15.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1160,7 +1166,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox16.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1172,7 +1178,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox17.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1184,7 +1190,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox18.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1196,7 +1202,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox19.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -1208,7 +1214,7 @@ Public Class Form5
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox20.KeyPress
         If (e.KeyChar < "0" _
         Or e.KeyChar > "9") _
-        And e.KeyChar <> "." Then
+        And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         ' The last permeability box wraps back to the layer 1 thickness.
@@ -1440,6 +1446,9 @@ Public Class Form5
 
         End If
 
+        ForeBrush.Dispose()
+        FetDraw.Dispose()
+        pG.Dispose()
     End Sub
     ''' <summary>
     ''' Clears the upper boxes and both radio buttons. TextBox511 and the layer table keep their
