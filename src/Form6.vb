@@ -11,6 +11,7 @@ Public Class Form6
     Const SWP_NOZORDER = &H4
     Const SWP_NOACTIVATE = &H10
     Dim intHookProcHandle As Integer
+    Dim cbtProcDelegate As tagCBTProc
     Delegate Function tagCBTProc(ByVal nCode As Integer, ByVal wParam As System.IntPtr, ByVal lParam As Integer) As Integer
 
     Public Declare Function GetWindowLong Lib "user32.dll" _
@@ -249,10 +250,6 @@ Public Class Form6
                 GoTo 9210
             End If
             D(11) = CDbl(TextBox602.Text)
-            '影響範囲を書出し D(11) = >  C(11) / U(11) / C(14)
-            FilePut(filenum, D(11), 49)
-            FilePut(filenum, D(11), 61)
-            FilePut(filenum, D(11), 64)
         End If
         'ウエル設置－円形の場合　配列番号[12][13][14][15]  32 33 34 35
         If D(3) = 2 Then
@@ -269,6 +266,11 @@ Public Class Form6
 
             D(12) = CDbl(TextBox604.Text)
             D(13) = CDbl(TextBox605.Text)
+            If D(13) > 40 Then
+                MsgBox("ウエル本数は40本以下で入力して下さい")
+                FileClose(filenum)
+                GoTo 9210
+            End If
             X(1, 0) = 0
             Y(1, 0) = D(12)
             ' Wells sit on a circle of radius D(12) centred at (D(12), D(12)). They start at the
@@ -295,8 +297,11 @@ Public Class Form6
             End If
 
             D(13) = CDbl(TextBox605.Text)
-            ' Record 66 is written again with D(13) in the block after confirmation.
-            FilePut(filenum, D(13), 66)
+            If D(13) > 40 Then
+                MsgBox("ウエル本数は40本以下で入力して下さい")
+                FileClose(filenum)
+                GoTo 9210
+            End If
 
             For I = 0 To 39
                 X(1, I) = 0
@@ -306,6 +311,11 @@ Public Class Form6
             For I = 0 To D(13) - 1
                 ' Grid cells are read by (row, column), with column 1 as X and column 2 as Y. Only
                 ' the first D(13) rows are read; the rest were zeroed above.
+                If IsNumeric(DataGrid1.Item(I, 1)) = False Or IsNumeric(DataGrid1.Item(I, 2)) = False Then
+                    MsgBox("座標は数値を入力して下さい")
+                    FileClose(filenum)
+                    GoTo 9210
+                End If
                 X(1, I) = DataGrid1.Item(I, 1) 'X座標
                 Y(1, I) = DataGrid1.Item(I, 2) 'Y座標
             Next
@@ -362,8 +372,9 @@ Public Class Form6
         ' when it activates. The prompt appears only if the hook was set.
         hInstance = GetWindowLong(Me.Handle, GWL_HINSTANCE)  'フォームのインスタンス取得（フォームのFShow）
         intThisThread = GetCurrentThreadId()                '現在のスレッドID取得
+        cbtProcDelegate = New tagCBTProc(AddressOf CBTProc)
         intHookProcHandle = SetWindowsHookEx(WH_CBT, _
-            New tagCBTProc(AddressOf CBTProc), _
+            cbtProcDelegate, _
             hInstance, _
             intThisThread)
         If intHookProcHandle <> 0 Then
@@ -377,6 +388,13 @@ Public Class Form6
             TextBoxCls()
             PictureBoxCls()
             GoTo 9210
+        End If
+
+        If D(2) = 2 Then
+            '影響範囲を書出し D(11) = >  C(11) / U(11) / C(14)
+            FilePut(filenum, D(11), 49)
+            FilePut(filenum, D(11), 61)
+            FilePut(filenum, D(11), 64)
         End If
 
         ' This record layout is shared with Form6_Load: 64–68 hold D(11)–D(15), 720–799 X/Y pairs,
@@ -483,7 +501,10 @@ Public Class Form6
             g.DrawString(TBNO, Font, myBrush, X1 - 6, Y1 - 16)
         Next
         g.Dispose()
+        myBrush.Dispose()
+        Dim oldImage As Image = PictureBox601.Image
         PictureBox601.Image = canvas
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
     'ウエルの座標図の縮尺計算
     Private Sub GraphicsCALC()
@@ -536,7 +557,7 @@ Public Class Form6
         ' Enter is not a digit either, so it is cancelled too, which keeps the multiline box from
         ' taking a newline while focus moves on.
         If ((e.KeyChar < "0"c Or e.KeyChar > "9"c) And _
-            CStr(e.KeyChar) <> ".") Then
+            CStr(e.KeyChar) <> "." And e.KeyChar <> ControlChars.Back) Then
             '押されたキーが 0～9でない場合は、イベントをキャンセルする
             e.Handled = True
         End If
@@ -554,7 +575,7 @@ Public Class Form6
 
     Private Sub TextBox604_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox604.KeyPress
         If ((e.KeyChar < "0"c Or e.KeyChar > "9"c) And _
-           CStr(e.KeyChar) <> ".") Then
+           CStr(e.KeyChar) <> "." And e.KeyChar <> ControlChars.Back) Then
             '押されたキーが 0～9でない場合は、イベントをキャンセルする
             e.Handled = True
         End If
@@ -565,7 +586,7 @@ Public Class Form6
 
     Private Sub TextBox605_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox605.KeyPress
         If ((e.KeyChar < "0"c Or e.KeyChar > "9"c) And _
-           CStr(e.KeyChar) <> ".") Then
+           CStr(e.KeyChar) <> "." And e.KeyChar <> ControlChars.Back) Then
             '押されたキーが 0～9でない場合は、イベントをキャンセルする
             e.Handled = True
         End If
