@@ -21,6 +21,11 @@ Public Class Form7
     ''' </summary>
     Private intHookProcHandle As Integer
 
+    ''' <summary>
+    ''' This holds the delegate passed to SetWindowsHookEx for as long as the hook may call it.
+    ''' </summary>
+    Private objHookProc As tagCBTProc
+
     Public Declare Function GetWindowLong Lib "user32.dll" Alias "GetWindowLongA" (ByVal hWnd As IntPtr, ByVal nIndex As Integer) As IntPtr
     Public Declare Function GetCurrentThreadId Lib "kernel32.dll" () As Integer
     Public Declare Function SetWindowsHookEx Lib "user32.dll" Alias "SetWindowsHookExA" (ByVal idHook As Integer, ByVal lpfn As tagCBTProc, ByVal hMod As IntPtr, ByVal dwThreadId As Integer) As Integer
@@ -189,12 +194,15 @@ Public Class Form7
             FileClose(filenum)
             Exit Sub
         End If
+        If CDbl(TextBox701.Text) < 1 Or CDbl(TextBox701.Text) > 12 Or CDbl(TextBox701.Text) <> Int(CDbl(TextBox701.Text)) Then
+            MsgBox("確認位置数は1～12の整数を入力して下さい")
+            FileClose(filenum)
+            Exit Sub
+        End If
 
-        ' Record 93 is written here, before any coordinate is checked. An early exit from a later
-        ' check does not undo this write.
+        ' Record 93 is written only after the coordinates are checked and confirmed.
         D(16) = 1
         D(16) = TextBox701.Text
-        FilePut(filenum, D(16), 93)
 
         ' Only the rows up to the entered count are checked. The Select has no case past 12, so
         ' any higher count adds no further checks.
@@ -416,7 +424,8 @@ endloop:
         lThreadID = GetCurrentThreadId()
 
         '¨ set the hook
-        intHookProcHandle = SetWindowsHookEx(WH_CBT, AddressOf CBTProc, lhInst, lThreadID)
+        objHookProc = AddressOf CBTProc
+        intHookProcHandle = SetWindowsHookEx(WH_CBT, objHookProc, lhInst, lThreadID)
         ' Msg is assigned only when the hook was set. If SetWindowsHookEx returns 0, no box
         ' appears and Msg keeps whatever value it held before.
         If intHookProcHandle <> 0 Then
@@ -557,10 +566,13 @@ endloop:
         Next I
 
         objGraphics.Dispose()
+        objBrush.Dispose()
 
         ' The bitmap is shown through Image, so the drawing is kept when the box repaints.
         ' Form7_Paint still rebuilds it.
+        Dim objOldImage As System.Drawing.Image = PictureBox701.Image
         PictureBox701.Image = objBitmap
+        If objOldImage IsNot Nothing Then objOldImage.Dispose()
 
 
     End Sub
@@ -644,9 +656,9 @@ endloop:
 
     Private Sub TextBox701_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox701.KeyPress
 
-        ' Only digits and "." pass, so a minus sign cannot be typed. This matches the red label
+        ' Only digits, "." and Backspace pass, so a minus sign cannot be typed. This matches the red label
         ' asking for positive first-quadrant values.
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         ' If Enter key, cursor move
@@ -662,7 +674,7 @@ endloop:
 
         '―　小数点、数字以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
         ' If Enter key, cursor move
@@ -678,7 +690,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -695,7 +707,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -712,7 +724,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -729,7 +741,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -745,7 +757,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -762,7 +774,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -779,7 +791,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -796,7 +808,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -813,7 +825,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -830,7 +842,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -847,7 +859,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -864,7 +876,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -881,7 +893,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -898,7 +910,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -915,7 +927,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -932,7 +944,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -949,7 +961,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -966,7 +978,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -983,7 +995,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -1000,7 +1012,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -1017,7 +1029,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -1034,7 +1046,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
@@ -1051,7 +1063,7 @@ endloop:
 
         '―　小数点、数値（０～９）、ピリオド以外の入力を無効とする
 
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "." And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
 
