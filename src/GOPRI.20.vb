@@ -210,7 +210,7 @@ Partial Public Class GOPRI
                     BSE4 = Format(HK(1), "##0.0000000000") '透水係数
                 End If
                 ' Layer I1 takes its planned level from HK(0)-HK(4), layer I2 lowers the running
-                ' level by HK(9), and any other layer lowers it by DT(I1,0). For example,
+                ' level by HK(9), and any other layer lowers it by DT(I-1,0). For example,
                 ' HK(0)=10, HK(4)=2 and I1=1 gives layer 1 a level of 10.000 and a planned level
                 ' of 8.000.
                 If I = I1 Then
@@ -218,7 +218,7 @@ Partial Public Class GOPRI
                 ElseIf I = I2 Then
                     ML = MU - HK(9)
                 Else
-                    ML = MU - DT(I1, 0)
+                    ML = MU - DT(I - 1, 0)
                 End If
                 ' "###,##0.000" prints 1234.5 as 1,234.500.
                 BSE2 = Format(MU, "###,##0.000") '水位高
