@@ -175,6 +175,7 @@ Partial Public Class GOPRI
                 PTEXT(3) = "  　" & SF1 & "　曲管（45°）"
                 .DrawString(PTEXT(3), FONTAP, Brushes.Black, 116, Y5)
 
+                X5 = 188
                 Y5 = Y5 + 32
                 '-------------------------------------------------------------
                 If SE(12) = 0 Then
