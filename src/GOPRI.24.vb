@@ -47,9 +47,9 @@ Partial Public Class GOPRI
             '-------------------------------------------  
 
             Y5 = 100
-            ' X5 is replaced by 188 inside the sluice valve block. When that block is skipped, the
-            ' check valve block is drawn from x 350.
-            X5 = 350
+            ' X5 is set to 188 again inside the sluice valve block, so the check valve block is
+            ' drawn from x 188 either way.
+            X5 = 188
 
             ' N7 is the subscript of the valve symbols and N8 that of the check valve legend. With
             ' N1=2, N2=3 and N3=1 they are 6 and 7, and the heading shows one more than N7, "(7)".
@@ -282,42 +282,44 @@ Partial Public Class GOPRI
 
 
             ' N7 and N8 are recomputed from N1 to N3, which drops the increment made above. The
-            ' check valve legend takes its subscripts from N8 and is drawn outside the SE(9) test,
-            ' so it prints even when the check valve formulas do not.
-            N7 = N1 + N2 + 1
-            N8 = N1 + N2 + N3 + 1
+            ' check valve legend takes its subscripts from N8 and is drawn only when SE(9) shows
+            ' a check valve.
+            If SE(9) > 0 Then
+                N7 = N1 + N2 + 1
+                N8 = N1 + N2 + N3 + 1
 
-            SF1 = Format(N7 + 1, "(#)")
-            SF2 = Format(N7, "f#")
-            SF3 = Format(N7, "hf#")
-            SF4 = Format(N7, "n#")
-            SF5 = Format(N7, "Hf#")
-            SF6 = Format(N8, "f#")
-            SF7 = Format(N8, "hf#")
-            SF8 = Format(N8, "n#")
-            Sf9 = Format(N8, "Hf#")
+                SF1 = Format(N7 + 1, "(#)")
+                SF2 = Format(N7, "f#")
+                SF3 = Format(N7, "hf#")
+                SF4 = Format(N7, "n#")
+                SF5 = Format(N7, "Hf#")
+                SF6 = Format(N8, "f#")
+                SF7 = Format(N8, "hf#")
+                SF8 = Format(N8, "n#")
+                Sf9 = Format(N8, "Hf#")
 
-            .DrawString("ここに、", FONTAP, Brushes.Black, 184, Y5)
-            .DrawString(SF6, FONTAP, Brushes.Black, 255, Y5, stringFormat02)
-            .DrawString("：キャッチ弁の損失係数", FONTAP, Brushes.Black, 258, Y5)
-            Y5 = Y5 + 20
-            .DrawString("Ｄ", FONTAP, Brushes.Black, 255, Y5, stringFormat02)
-            .DrawString("：管径（ｍ）", FONTAP, Brushes.Black, 258, Y5)
-            .DrawString("Ｒ", FONTAP, Brushes.Black, 255, Y5 + 20, stringFormat02)
-            .DrawString("：半径（ｍ）", FONTAP, Brushes.Black, 258, Y5 + 20)
-            Y5 = Y5 + 40
-            .DrawString("Ｖ", FONTAP, Brushes.Black, 255, Y5, stringFormat02)
-            .DrawString("：流速（ｍ/sec）", FONTAP, Brushes.Black, 258, Y5)
-            .DrawString("ｇ", FONTAP, Brushes.Black, 255, Y5 + 20, stringFormat02)
-            .DrawString("：重力加速度　9.8（ｍ/sec2）", FONTAP, Brushes.Black, 258, Y5 + 20)
-            Y5 = Y5 + 40
-            .DrawString(SF7, FONTAP, Brushes.Black, 255, Y5, stringFormat02)
-            .DrawString("：キャッチ弁１個当りの損失水頭（ｍ）", FONTAP, Brushes.Black, 258, Y5)
-            .DrawString(SF8, FONTAP, Brushes.Black, 255, Y5 + 20, stringFormat02)
-            .DrawString("：キャッチ弁の個数（個）", FONTAP, Brushes.Black, 258, Y5 + 20)
-            .DrawString(Sf9, FONTAP, Brushes.Black, 255, Y5 + 40, stringFormat02)
-            .DrawString("：キャッチ弁の損失水頭（ｍ）", FONTAP, Brushes.Black, 258, Y5 + 40)
-            Y5 = Y5 + 72
+                .DrawString("ここに、", FONTAP, Brushes.Black, 184, Y5)
+                .DrawString(SF6, FONTAP, Brushes.Black, 255, Y5, stringFormat02)
+                .DrawString("：キャッチ弁の損失係数", FONTAP, Brushes.Black, 258, Y5)
+                Y5 = Y5 + 20
+                .DrawString("Ｄ", FONTAP, Brushes.Black, 255, Y5, stringFormat02)
+                .DrawString("：管径（ｍ）", FONTAP, Brushes.Black, 258, Y5)
+                .DrawString("Ｒ", FONTAP, Brushes.Black, 255, Y5 + 20, stringFormat02)
+                .DrawString("：半径（ｍ）", FONTAP, Brushes.Black, 258, Y5 + 20)
+                Y5 = Y5 + 40
+                .DrawString("Ｖ", FONTAP, Brushes.Black, 255, Y5, stringFormat02)
+                .DrawString("：流速（ｍ/sec）", FONTAP, Brushes.Black, 258, Y5)
+                .DrawString("ｇ", FONTAP, Brushes.Black, 255, Y5 + 20, stringFormat02)
+                .DrawString("：重力加速度　9.8（ｍ/sec2）", FONTAP, Brushes.Black, 258, Y5 + 20)
+                Y5 = Y5 + 40
+                .DrawString(SF7, FONTAP, Brushes.Black, 255, Y5, stringFormat02)
+                .DrawString("：キャッチ弁１個当りの損失水頭（ｍ）", FONTAP, Brushes.Black, 258, Y5)
+                .DrawString(SF8, FONTAP, Brushes.Black, 255, Y5 + 20, stringFormat02)
+                .DrawString("：キャッチ弁の個数（個）", FONTAP, Brushes.Black, 258, Y5 + 20)
+                .DrawString(Sf9, FONTAP, Brushes.Black, 255, Y5 + 40, stringFormat02)
+                .DrawString("：キャッチ弁の損失水頭（ｍ）", FONTAP, Brushes.Black, 258, Y5 + 40)
+                Y5 = Y5 + 72
+            End If
 
         End With
     End Sub
