@@ -187,7 +187,7 @@ Partial Public Class GOPRI
         End If
         g.DrawString("ここに、", FONTAP, Brushes.Black, 184, Y5)
         g.DrawString("Ｑp", FONTAP, Brushes.Black, 255, Y5, stringFormat02)
-        g.DrawString("：スクリーンの可能揚水量（ｍ3/sec）", FONTAP, Brushes.Black, 258, Y5)
+        g.DrawString("：スクリーンの可能揚水量（ｍ3/min）", FONTAP, Brushes.Black, 258, Y5)
         g.DrawString("ｑb", FONTAP, Brushes.Black, 255, Y5 + 20, stringFormat02)
         g.DrawString("：設計必要揚水量（ｍ3/min）", FONTAP, Brushes.Black, 258, Y5 + 20)
         g = Nothing
