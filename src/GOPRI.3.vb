@@ -207,18 +207,23 @@ Partial Public Class GOPRI
 
     Private Sub ButtonC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonC.Click
 
-        ' This file write lies outside the Try block, so an error here skips the page settings
-        ' below and shows no message box.
+        ' This file write has its own Try, so an error here shows a message box and the page
+        ' settings below still run.
         filenum = FreeFile()
         'ファイルオープン
         FileOpen(filenum, savefile, OpenMode.Random)
-        ComName = TextBoxC.Text
-        ' In Random mode the text goes into record 800. With the default record length of 128
-        ' bytes, that record starts at byte 102272. Reading it back needs the same record number
-        ' and record length.
-        FilePut(filenum, ComName, 800)
-        'ファイルクローズ
-        FileClose(filenum)
+        Try
+            ComName = TextBoxC.Text
+            ' In Random mode the text goes into record 800. With the default record length of 128
+            ' bytes, that record starts at byte 102272. Reading it back needs the same record number
+            ' and record length.
+            FilePut(filenum, ComName, 800)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        Finally
+            'ファイルクローズ
+            FileClose(filenum)
+        End Try
 
         Try
             PrintDocument1.DefaultPageSettings = PPrintSetting
@@ -356,6 +361,7 @@ Partial Public Class GOPRI
                 .DrawString(NXXA, FONTST, Brushes.Black, XXTOP - .MeasureString(NXXA, FONTST).Width,
                             NXXA * NXXB + YYTOP + (NXXB / 2) - (.MeasureString(NXXA, FONTST).Height / 2))
             Next
+            drawPEN.Dispose()
         End With
 
     End Sub
