@@ -488,6 +488,9 @@ Partial Public Class GOPRI
         FONTA = FontDialogA.Font
         FONTB = FontDialogB.Font
         FONTC = FontDialogC.Font
+        If FONTAP IsNot Nothing Then FONTAP.Dispose()
+        If FONTSP IsNot Nothing Then FONTSP.Dispose()
+        If FONTMP IsNot Nothing Then FONTMP.Dispose()
         FONTAP = New Font("MS UI Gothic", 11, FontStyle.Regular)
         FONTSP = New Font("MS UI Gothic", 14, FontStyle.Regular)
         FONTMP = New Font("MS UI Gothic", 9, FontStyle.Regular)
@@ -525,6 +528,7 @@ Partial Public Class GOPRI
         ' so plan Y is subtracted from PLANY throughout.
         PL.DrawLine(PENN, PLANX - 4, PLANY, PLANX + PLANX1, PLANY)
         PL.DrawLine(PENN, PLANX, PLANY - PLANY1, PLANX, PLANY + 4)
+        PENN.Dispose()
         PL.DrawString("X", FONTAP, Brushes.Black, PLANX + PLANX1 - 8, PLANY + 8)
         PL.DrawString("Y", FONTAP, Brushes.Black, PLANX - 12, PLANY - PLANY1 + 8)
         For I = 0 To D(5) - 1
