@@ -127,6 +127,8 @@ Partial Public Class GOPRI
             .DrawLine(Pens.Black, VIEWX(0) - 15, VIEWY(6) + 3, VIEWX(0) + 15, VIEWY(6) + 3)
             .DrawLine(Pens.Black, VIEWX(0) - 10, VIEWY(6) + 6, VIEWX(0) + 10, VIEWY(6) + 6)
             .DrawLine(Pens.Black, VIEWX(0) - 5, VIEWY(6) + 9, VIEWX(0) + 5, VIEWY(6) + 9)
+            PN0.Dispose()
+            BR1.Dispose()
 
         End With
     End Sub
@@ -186,6 +188,8 @@ Partial Public Class GOPRI
             .DrawString("被圧帯水層", FONTAP, Brushes.Black, CSng(VIEWX(2)), CSng(((VIEWY(4) + VIEWY(0)) / 2) - 16))
             .DrawString("B", FONTAP, Brushes.Black, CSng(VIEWX(9)), CSng(((VIEWY(4) + VIEWY(0)) / 2) - 8), _
             stringFormat02)
+            PN0.Dispose()
+            BR1.Dispose()
         End With
     End Sub
 
