@@ -188,6 +188,8 @@ Partial Public Class GOPRI
                             VIEWX(13), (VIEWY(2) + VIEWY(6)) / 2 - 8, stringFormat02)
             End If
 
+            myPen.Dispose()
+            hatchBrush2.Dispose()
         End With
 
     End Sub
@@ -320,6 +322,9 @@ Partial Public Class GOPRI
             .DrawLine(System.Drawing.Pens.Black, VIEWX(0) - 15, VIEWY(3) + 3, VIEWX(0) + 15, VIEWY(3) + 3)
             .DrawLine(System.Drawing.Pens.Black, VIEWX(0) - 10, VIEWY(3) + 6, VIEWX(0) + 10, VIEWY(3) + 6)
             .DrawLine(System.Drawing.Pens.Black, VIEWX(0) - 5, VIEWY(3) + 9, VIEWX(0) + 5, VIEWY(3) + 9)
+            myPen.Dispose()
+            myPen2.Dispose()
+            hatchBrush2.Dispose()
         End With
 
     End Sub
