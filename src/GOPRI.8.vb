@@ -31,6 +31,9 @@ Partial Public Class GOPRI
         FONTA = FontDialogA.Font
         FONTB = FontDialogB.Font
         FONTC = FontDialogC.Font
+        If FONTAP IsNot Nothing Then FONTAP.Dispose()
+        If FONTSP IsNot Nothing Then FONTSP.Dispose()
+        If FONTMP IsNot Nothing Then FONTMP.Dispose()
         FONTAP = New Font("MS UI Gothic", 11, FontStyle.Regular)
         FONTSP = New Font("MS UI Gothic", 14, FontStyle.Regular)
         FONTMP = New Font("MS UI Gothic", 9, FontStyle.Regular)
