@@ -264,13 +264,13 @@ Public Class Form6
                 GoTo 9210
             End If
 
-            D(12) = CDbl(TextBox604.Text)
-            D(13) = CDbl(TextBox605.Text)
-            If D(13) > 40 Then
+            If CDbl(TextBox605.Text) > 40 Then
                 MsgBox("ウエル本数は40本以下で入力して下さい")
                 FileClose(filenum)
                 GoTo 9210
             End If
+            D(12) = CDbl(TextBox604.Text)
+            D(13) = CDbl(TextBox605.Text)
             X(1, 0) = 0
             Y(1, 0) = D(12)
             ' Wells sit on a circle of radius D(12) centred at (D(12), D(12)). They start at the
@@ -296,12 +296,12 @@ Public Class Form6
                 GoTo 9210
             End If
 
-            D(13) = CDbl(TextBox605.Text)
-            If D(13) > 40 Then
+            If CDbl(TextBox605.Text) > 40 Then
                 MsgBox("ウエル本数は40本以下で入力して下さい")
                 FileClose(filenum)
                 GoTo 9210
             End If
+            D(13) = CDbl(TextBox605.Text)
 
             For I = 0 To 39
                 X(1, I) = 0
