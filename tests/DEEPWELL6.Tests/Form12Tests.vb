@@ -65,6 +65,23 @@ Public Class Form12Tests
         Next
     End Sub
 
+    ''' <summary>
+    ''' Unsteady, check point 1 on well 1 at (0, 15): that well adds nothing, as a zero distance in the
+    ''' steady product; the other 7 are 8 x 15^7 apart in product.
+    ''' </summary>
+    <Fact>
+    Public Sub UnsteadyCheckPointOnAWell()
+        Dim main = Projects.Unsteady()
+        Put(128, 8) : Put(134, 300) : Put(135, 2) : Put(705, 0.5) : Put(94, 0) : Put(95, 15)
+        main.Button109.PerformClick()
+        Drive(Of Form12)(Sub() Application.OpenForms.OfType(Of Form8)().Single().Button804.PerformClick(),
+            Sub(f)
+                f.Button1203.PerformClick()
+                Assert.Equal(0.0796 * 0.5 / 0.2 * (7 * Math.Log(2.25 * 0.2 * 14400 / 0.001) - 2 * Math.Log(8 * 15 ^ 7)), H(0, 3), 9)
+                f.Close()
+            End Sub)
+    End Sub
+
     Private fromMain As Integer
 
     Private Sub Press(ByVal f As Form, ByVal ParamArray buttons() As String)

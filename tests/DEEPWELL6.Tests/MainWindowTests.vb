@@ -126,6 +126,35 @@ Public Class MainWindowTests
         Assert.Equal(25 / 3, Rec(708), 6)
         Assert.Equal(25 / 3, Rec(709), 6)
         Assert.Equal(80 / (2 * Math.PI), Rec(13), 6)
+        ' The same outline entered counterclockwise has the same centroid.
+        Drive(Of Form3)(Sub() main.Button104.PerformClick(), Sub(f)
+                                                                 Fill(f, "TextBox304", "20", "TextBox305", "0", "TextBox306", "20", "TextBox307", "10",
+                                                                      "TextBox308", "10", "TextBox309", "10", "TextBox310", "10", "TextBox311", "20",
+                                                                      "TextBox312", "0", "TextBox313", "20", "TextBox314", "0", "TextBox315", "0")
+                                                                 f.Button301.PerformClick()
+                                                             End Sub)
+        Assert.Equal(25 / 3, Rec(708), 6)
+        Assert.Equal(25 / 3, Rec(709), 6)
+    End Sub
+
+    <Fact>
+    Public Sub CountsBeyondTheInputRowsAreRefused()
+        Dim main = Steady(True)
+        Shown.Clear()
+        Reopen(Of Form3)(main.Button104, Sub(f)
+                                             f.TextBox303.Text = "13"
+                                             f.Button301.PerformClick()
+                                         End Sub)
+        Reopen(Of Form6)(main.Button106, Sub(f)
+                                             Fill(f, "TextBox604", "15", "TextBox605", "41")
+                                             f.Button601.PerformClick()
+                                         End Sub)
+        Reopen(Of Form7)(main.Button108, Sub(f)
+                                             f.TextBox701.Text = "13"
+                                             f.Button701.PerformClick()
+                                         End Sub)
+        Assert.Equal({"変化点数は3以上12以下の整数です", "ウエル本数は40本以下で入力して下さい", "確認位置数は1～12の整数を入力して下さい"}, Shown)
+        Assert.Equal({4, 8, 2}, {Rec(8), Rec(66), Rec(93)})
     End Sub
 
     <Fact>
@@ -149,7 +178,50 @@ Public Class MainWindowTests
         Dim main = Unsteady()
         Assert.Equal({2, 23, 5, 8, 14400, 1.2}, {Rec(50), Rec(51), Rec(52), Rec(54), Rec(59), Rec(60)})
         Assert.Equal(0.01, Rec(57))
-        Reopen(Of Form5)(main.Button105, Sub(f) Assert.Equal("14,400.000", f.TextBox510.Text))
+        Reopen(Of Form5)(main.Button105, Sub(f)
+                                             Assert.Equal("14,400.000", f.TextBox510.Text)
+                                             f.TextBox4.Text = ""
+                                             f.Button501.PerformClick()
+                                             Assert.Equal("第2層の透水係数は数値を入力してください", Shown.Last())
+                                         End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GroundwaterMistakesAreReportedUntilTheInputIsRight()
+        Dim main = BasicData(False, False)
+        Shown.Clear()
+        Drive(Of Form4)(Sub() main.Button105.PerformClick(),
+            Sub(f)
+                f.Radio401.Checked = True
+                Fill(f, "TextBox401", "2", "TextBox404", "0", "TextBox405", "0.3", "TextBox406", "10", "TextBox407", "0.8",
+                     "TextBox409", "0.001", "TextBox410", "1.2", "TextBox1", "5", "TextBox2", "0", "TextBox3", "20", "TextBox4", "")
+                f.Button401.PerformClick()
+                f.TextBox404.Text = "5"
+                f.Button401.PerformClick()
+                f.TextBox4.Text = "0.01"
+                f.Button401.PerformClick()
+            End Sub)
+        Assert.Equal({"水位低下量を入力して確定してください", "第2層の透水係数は数値を入力してください"}, Shown.Take(2))
+        Assert.Equal(0.01, Rec(46))
+    End Sub
+
+    <Fact>
+    Public Sub LayerBandAverageStartsAtTheInitialLevel()
+        Dim main = NewProject()
+        Drive(Of Form2)(Sub() main.Button103.PerformClick(), Sub(f)
+                                                                 f.Radio201.Checked = True
+                                                                 f.RadioButton4.Checked = True
+                                                                 f.Button201.PerformClick()
+                                                             End Sub)
+        ' Unconfined, GL = 12 m: the band down to GL + S = 17 m lies in layer 2, where k = 0.01.
+        Drive(Of Form4)(Sub() main.Button105.PerformClick(),
+            Sub(f)
+                f.Radio402.Checked = True
+                Fill(f, "TextBox401", "12", "TextBox404", "5", "TextBox405", "0.3", "TextBox406", "10", "TextBox407", "0.8",
+                     "TextBox409", "0.001", "TextBox410", "1.2", "TextBox1", "10", "TextBox2", "0.02", "TextBox3", "15", "TextBox4", "0.01")
+                f.Button401.PerformClick()
+            End Sub)
+        Assert.Equal(0.01, Rec(46), 12)
     End Sub
 
     <Fact>
@@ -168,6 +240,18 @@ Public Class MainWindowTests
         Reopen(Of Form6)(main.Button106, Sub(f) Assert.Equal("300.000", f.TextBox602.Text))
         Reopen(Of Form18)(main.Button107, Sub(f) Assert.True(f.Radio2.Checked))
         Reopen(Of Form7)(main.Button108, Sub(f) Assert.Equal("50.000", f.TextBox704.Text))
+    End Sub
+
+    <Fact>
+    Public Sub PlannedPointWithoutAMethodNeedsTypedCoordinates()
+        Dim main = BasicData(False, False)
+        Answers.Enqueue(DialogResult.Yes)
+        Reopen(Of Form18)(main.Button107, Sub(f)
+                                              f.Button702.PerformClick()
+                                              f.Button701.PerformClick()
+                                              Assert.Equal("X座標は数値を入力してください", Shown.Last())
+                                          End Sub)
+        Assert.Equal(0.0#, Rec(70))
     End Sub
 
     ''' <summary>Issue 12: a restarted program knows only what OpenFile reads.</summary>
@@ -199,8 +283,9 @@ Public Class MainWindowTests
         Drive(Of Form2)(Sub() main.Button104.PerformClick(),
             Sub(f)
                 f.TextBox201.Text = "テスト工事"
-                f.Radio201.Checked = True
+                f.Radio202.Checked = True
                 f.Button201.PerformClick()
+                Assert.Equal(9999, NEW2)
             End Sub)
         Reopen(Of Form2)(main.Button103, Sub(f) Assert.Equal("テスト工事", f.TextBox201.Text))
     End Sub
