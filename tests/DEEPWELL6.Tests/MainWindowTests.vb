@@ -1,4 +1,4 @@
-''' <summary>Issue 2: the main window, the project file and the input forms.</summary>
+''' <summary>The main window, the project file and the input forms.</summary>
 Public Class MainWindowTests
 
     ''' <summary>Shows form T from the main window's command and hands it to check, then closes it.</summary>
