@@ -87,5 +87,9 @@ Partial Class GOPRI
     Friend WithEvents PrintDocument29 As System.Drawing.Printing.PrintDocument
     Friend WithEvents PrintDocument30 As System.Drawing.Printing.PrintDocument
     Friend WithEvents PrintDocument31 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument32 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument33 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument34 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument26 As System.Drawing.Printing.PrintDocument
 
 End Class
