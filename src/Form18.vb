@@ -466,7 +466,7 @@ Public Class Form18
         ' ダイアログの位置
         If nCode = HCBT_ACTIVATE Then
             ' フックの位置を設定
-            SetWindowPos(wParam, IntPtr.Zero, LINE19, LINE20, 0, 0, &H15)
+            SetWindowPos(wParam, IntPtr.Zero, LINE19, LINE20, 0, 0, SWP_NOSIZE Or SWP_NOZORDER Or SWP_NOACTIVATE)
 
             ' Unhooked after the first activation, so only the message box is moved.
             Call UnhookWindowsHookEx(intHookProcHandle)

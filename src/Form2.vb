@@ -142,7 +142,7 @@ Public Class Form2
             If EIKYO = 1.0# Then
                 Msg = MsgBox("非定常の場合は加重平均値の影響半径を選んでください", , "必要揚水量計算の影響半径の算定方法の入力ミス")
             End If
-            If Msg = 1 Then
+            If Msg = vbOK Then
                 Msg = 10
                 Exit Sub
             End If

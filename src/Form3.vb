@@ -40,7 +40,7 @@ Public Class Form3
         ' instead.
         If NEW3 = 999 And NEW2 <> 9999 Then
             Msg = MsgBox("基本データが未入力です", MsgBoxStyle.OkOnly, "データ入力不足")
-            If Msg = 1 Then
+            If Msg = vbOK Then
                 FileClose(filenum)
                 Me.Close()
                 Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -206,7 +206,7 @@ Public Class Form3
         If D(5) < 3 Or D(5) > 12 Or D(5) <> Int(D(5)) Then
             Msg = MsgBox("変化点数は3以上12以下の整数です", MsgBoxStyle.OkOnly, "変化点数入力ミス")
         End If
-        If Msg = 1 Then
+        If Msg = vbOK Then
             Call TextBoxCls()
             FileClose(filenum)
             Exit Sub
@@ -411,9 +411,8 @@ L0:
         Msg = MsgBox("入力終了ＯＫ", MsgBoxStyle.YesNo) ' Define message.
 CBT_Over:
         Call GraphicsCALC()
-        ' 7 is the "No" answer of the Yes/No box. On "No" the fields and drawing are cleared and
-        ' nothing below is written.
-        If Msg = 7 Then
+        ' On "No" the fields and drawing are cleared and nothing below is written.
+        If Msg = vbNo Then
             FileClose(filenum)
             Call TextBoxCls()
             Call PictureBoxCls()
@@ -507,7 +506,7 @@ CBT_Over:
     End Sub
     Private Sub Button302_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button302.Click
         Msg = MsgBox("データ再入力", MsgBoxStyle.YesNo, "データ入力")
-        If Msg = 7 Then
+        If Msg = vbNo Then
             FileClose(filenum)
             Me.Close()
             Exit Sub

@@ -58,7 +58,7 @@ Public Class Form4
         ' Form2 is shown modally and Load ends there.
         If (NEW4 = 999 AndAlso NEW2 <> 9999) Then
             Msg = MsgBox("基本データが未入力です", 0, "データ入力不足")
-            If (Msg = 1) Then
+            If (Msg = vbOK) Then
                 Me.DialogResult = DialogResult.OK
                 Dim FORMDATA As Form
                 FORMDATA = New Form2
@@ -273,7 +273,7 @@ Public Class Form4
 
         ' MsgBox with style 0 returns 1, so any warning above ends the click here. 10 matches no
         ' MsgBox result.
-        If (Msg = 1) Then
+        If (Msg = vbOK) Then
             Msg = 10
             Exit Sub
         End If
@@ -745,9 +745,9 @@ Public Class Form4
         If (intHookProcHandle <> 0) Then
             Msg = MsgBox("透水係数の平均値はOKですか", 36, "入力値の確認")
         End If
-        ' 7 is the No answer. It clears the computed boxes and the layer rows and saves nothing.
+        ' No clears the computed boxes and the layer rows and saves nothing.
         ' Msg is set to 10, which no MsgBox returns, so it is not read as an answer later.
-        If Msg = 7 Then
+        If Msg = vbNo Then
             Call TextBoxCls1()
             Msg = 10
             FileClose(filenum)
@@ -809,7 +809,7 @@ Public Class Form4
     ''' </summary>
     Private Sub Button402_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button402.Click
         Msg = MsgBox("データ再入力", MsgBoxStyle.YesNo, "データ入力")
-        If Msg = 7 Then
+        If Msg = vbNo Then
             FileClose(filenum)
             Me.Close()
             Exit Sub

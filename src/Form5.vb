@@ -327,7 +327,7 @@ Public Class Form5
         If D(10) <= 0 Then
             Msg = MsgBox("仮想井戸半径のデータが未入力です" & "" & vbCr & _
                       " *　仮値としてRo=50mとします?　*", MsgBoxStyle.YesNo, "データ未入力")
-            If Msg = 7 Then
+            If Msg = vbNo Then
                 FileClose(filenum)
                 Me.Close()
                 Exit Sub
@@ -785,9 +785,9 @@ Public Class Form5
         If intHookProcHandle Then
             Msg = MsgBox("透水係数の平均値はOKですか", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "入力値の確認")
         End If
-        ' 7 is MsgBoxResult.No. The layer rows and computed boxes are cleared and nothing is
-        ' written, but U(1), U(7), T(18), HK, HS and HDW already hold the new values in memory.
-        If Msg = 7 Then
+        ' On No the layer rows and computed boxes are cleared and nothing is written, but U(1),
+        ' U(7), T(18), HK, HS and HDW already hold the new values in memory.
+        If Msg = vbNo Then
             TextBoxCls1()
             FileClose(filenum)
             Exit Sub
@@ -853,7 +853,7 @@ Public Class Form5
     Private Sub Button502_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button502.Click
 
         Msg = MsgBox("データ再入力", MsgBoxStyle.YesNo, "データ入力")
-        If Msg = 7 Then
+        If Msg = vbNo Then
             FileClose(filenum)
             Me.Close()
         Else
