@@ -160,6 +160,30 @@ Public Class GopriTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' Unconfined layers of 3, 1, 2 and 20 m, GL 2 m, S 5 m: H = 24 m, and the planned level lies in
+    ''' layer 4. The table lowers layer 1 to 23, each next layer by its own thickness to 22 and 20, and
+    ''' layer 4 to H - S = 19.
+    ''' </summary>
+    <Fact>
+    Public Sub LayerTableLowersEachLayerByItsOwnThickness()
+        Dim main = Projects.Steady(False, layers:={"TextBox1", "3", "TextBox2", "0.02", "TextBox3", "1", "TextBox4", "0.02",
+                                                   "TextBox5", "2", "TextBox6", "0.02", "TextBox7", "20", "TextBox8", "0.01"})
+        Drive(Of Form9)(Sub() ShowModal(New Form9), Sub(f)
+                                                         f.Button901.PerformClick()
+                                                         f.Button902.PerformClick()
+                                                     End Sub)
+        Drive(Of GOPRI)(Sub() main.Button110.PerformClick(),
+            Sub(f)
+                Do Until DocNo(f) = "24"
+                    f.NumericUpDown1.Value += 1
+                Loop
+                Render()
+                Assert.Equal("19.000", GetType(GOPRI).GetField("BSE3", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+                f.Close()
+            End Sub)
+    End Sub
+
     ''' <summary>Lets the preview draw its page (an error in a page shows a message box).</summary>
     Private Sub Render()
         For n As Integer = 1 To 25

@@ -7,16 +7,17 @@ Public Module Projects
     ''' <summary>
     ''' 定常: a 20 m square excavation, 8 wells on a circle of radius 15 m, planned point at the
     ''' centroid, two check points. Confined: a 5 m impermeable cap over 20 m of k = 0.01 m/min;
-    ''' unconfined: 10 m of k = 0.02 over 15 m of k = 0.01 m/min. typedR: R = 300 m typed in Form6.
+    ''' unconfined: 10 m of k = 0.02 over 15 m of k = 0.01 m/min. typedR: R = 300 m typed in Form6;
+    ''' layers: the layer boxes and their values, in place of those.
     ''' </summary>
-    Public Function Steady(ByVal confined As Boolean, Optional ByVal typedR As Boolean = False) As Form1
+    Public Function Steady(ByVal confined As Boolean, Optional ByVal typedR As Boolean = False, Optional ByVal layers() As String = Nothing) As Form1
         Dim main = BasicData(False, typedR)
         Drive(Of Form4)(Sub() main.Button105.PerformClick(),
             Sub(f)
                 If confined Then f.Radio401.Checked = True Else f.Radio402.Checked = True
                 Fill(f, "TextBox401", "2", "TextBox404", "5", "TextBox405", "0.3", "TextBox406", "10",
                      "TextBox407", "0.8", "TextBox409", "0.001", "TextBox410", "1.2")
-                Layers(f, confined)
+                If layers Is Nothing Then Projects.Layers(f, confined) Else Fill(f, layers)
                 f.Button401.PerformClick()
             End Sub)
         Return Wells(main, typedR)
