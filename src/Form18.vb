@@ -170,16 +170,6 @@ Public Class Form18
             Z(0) = 3
             TextBox702.ReadOnly = False
             TextBox703.ReadOnly = False
-            If IsNumeric(TextBox702.Text) = False Then
-                MsgBox("X座標は数値を入力してください")
-                FileClose(filenum)
-                Exit Sub
-            End If
-            If IsNumeric(TextBox703.Text) = False Then
-                MsgBox("Y座標は数値を入力してください")
-                FileClose(filenum)
-                Exit Sub
-            End If
         End If
 
         If Z(0) = 1 Then

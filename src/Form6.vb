@@ -251,6 +251,11 @@ Public Class Form6
             End If
             D(11) = CDbl(TextBox602.Text)
         End If
+        If IsNumeric(TextBox605.Text) AndAlso CDbl(TextBox605.Text) > 40 Then
+            MsgBox("ウエル本数は40本以下で入力して下さい")
+            FileClose(filenum)
+            GoTo 9210
+        End If
         'ウエル設置－円形の場合　配列番号[12][13][14][15]  32 33 34 35
         If D(3) = 2 Then
             If IsNumeric(TextBox604.Text) = False Then
@@ -264,11 +269,6 @@ Public Class Form6
                 GoTo 9210
             End If
 
-            If CDbl(TextBox605.Text) > 40 Then
-                MsgBox("ウエル本数は40本以下で入力して下さい")
-                FileClose(filenum)
-                GoTo 9210
-            End If
             D(12) = CDbl(TextBox604.Text)
             D(13) = CDbl(TextBox605.Text)
             X(1, 0) = 0
@@ -296,11 +296,6 @@ Public Class Form6
                 GoTo 9210
             End If
 
-            If CDbl(TextBox605.Text) > 40 Then
-                MsgBox("ウエル本数は40本以下で入力して下さい")
-                FileClose(filenum)
-                GoTo 9210
-            End If
             D(13) = CDbl(TextBox605.Text)
 
             For I = 0 To 39
